@@ -1,5 +1,21 @@
+<Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
 Partial Class L_Flow
     Inherits System.Windows.Forms.Form
+
+    'Form overrides dispose to clean up the component list.
+    <System.Diagnostics.DebuggerNonUserCode()> _
+    Protected Overrides Sub Dispose(ByVal disposing As Boolean)
+        Try
+            If disposing AndAlso components IsNot Nothing Then
+                components.Dispose()
+            End If
+        Finally
+            MyBase.Dispose(disposing)
+        End Try
+    End Sub
+
+    'Required by the Windows Form Designer
+    Private components As System.ComponentModel.IContainer
 
     'NOTE: the following procedure is required by the Windows Form Designer
     'It can be modified using the Windows Form Designer.  
@@ -1645,5 +1661,136 @@ Partial Class L_Flow
         Me.ResumeLayout(False)
 
     End Sub
-
+    Friend WithEvents ImageList1 As System.Windows.Forms.ImageList
+    Friend WithEvents ImageList2 As System.Windows.Forms.ImageList
+    Friend WithEvents TabPage6 As System.Windows.Forms.TabPage
+    Friend WithEvents TextBox1 As System.Windows.Forms.TextBox
+    Friend WithEvents Label21 As System.Windows.Forms.Label
+    Friend WithEvents Label25 As System.Windows.Forms.Label
+    Friend WithEvents Label26 As System.Windows.Forms.Label
+    Friend WithEvents Label27 As System.Windows.Forms.Label
+    Friend WithEvents RichTextBox1 As System.Windows.Forms.RichTextBox
+    Friend WithEvents Graficas As System.Windows.Forms.TabPage
+    Friend WithEvents Button_Viscosidad As System.Windows.Forms.Button
+    Friend WithEvents Button_Rugosidad As System.Windows.Forms.Button
+    Friend WithEvents Button_Caudal As System.Windows.Forms.Button
+    Friend WithEvents Button_Diametro As System.Windows.Forms.Button
+    Friend WithEvents TabPage3 As System.Windows.Forms.TabPage
+    Friend WithEvents PictureBox1 As System.Windows.Forms.PictureBox
+    Friend WithEvents GroupBox8 As System.Windows.Forms.GroupBox
+    Friend WithEvents Label19 As System.Windows.Forms.Label
+    Friend WithEvents PC_TOTAL_m As System.Windows.Forms.Label
+    Friend WithEvents PC_TOTAL As System.Windows.Forms.Label
+    Friend WithEvents ComboBox6 As System.Windows.Forms.ComboBox
+    Friend WithEvents GroupBox6 As System.Windows.Forms.GroupBox
+    Friend WithEvents PCdesnivel As System.Windows.Forms.Label
+    Friend WithEvents Label20 As System.Windows.Forms.Label
+    Friend WithEvents ComboBox4 As System.Windows.Forms.ComboBox
+    Friend WithEvents Label23 As System.Windows.Forms.Label
+    Friend WithEvents Elevacion As System.Windows.Forms.TextBox
+    Friend WithEvents Label24 As System.Windows.Forms.Label
+    Friend WithEvents Accesorios As System.Windows.Forms.TabPage
+    Friend WithEvents GroupBox7 As System.Windows.Forms.GroupBox
+    Friend WithEvents Label15 As System.Windows.Forms.Label
+    Friend WithEvents Label22 As System.Windows.Forms.Label
+    Friend WithEvents Label18 As System.Windows.Forms.Label
+    Friend WithEvents PCargaAccesorios As System.Windows.Forms.TextBox
+    Friend WithEvents ComboBox5 As System.Windows.Forms.ComboBox
+    Friend WithEvents Button8 As System.Windows.Forms.Button
+    Friend WithEvents BotonNuevoAccesorio As System.Windows.Forms.Button
+    Friend WithEvents DataGridView1 As System.Windows.Forms.DataGridView
+    Friend WithEvents Codigo As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents Descripcion As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents Cantidad As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents FactorK As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents Kv As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents PerdidaCarga As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents TabPrincipal As System.Windows.Forms.TabPage
+    Friend WithEvents Button2 As System.Windows.Forms.Button
+    Friend WithEvents Labelffriccion As System.Windows.Forms.Label
+    Friend WithEvents GroupBox3 As System.Windows.Forms.GroupBox
+    Friend WithEvents TipoFlujo As System.Windows.Forms.Label
+    Friend WithEvents Velocidad As System.Windows.Forms.Label
+    Friend WithEvents Label4 As System.Windows.Forms.Label
+    Friend WithEvents Reynolds As System.Windows.Forms.Label
+    Friend WithEvents Label1 As System.Windows.Forms.Label
+    Friend WithEvents Label5 As System.Windows.Forms.Label
+    Friend WithEvents GroupBox1 As System.Windows.Forms.GroupBox
+    Friend WithEvents ComboBox1 As System.Windows.Forms.ComboBox
+    Friend WithEvents Q As System.Windows.Forms.TextBox
+    Friend WithEvents Button1 As System.Windows.Forms.Button
+    Friend WithEvents Diametro As System.Windows.Forms.TextBox
+    Friend WithEvents Label3 As System.Windows.Forms.Label
+    Friend WithEvents LabelQ As System.Windows.Forms.Label
+    Friend WithEvents mm As System.Windows.Forms.Label
+    Friend WithEvents Densidad As System.Windows.Forms.TextBox
+    Friend WithEvents LabelDensidad As System.Windows.Forms.Label
+    Friend WithEvents ComboBox2 As System.Windows.Forms.ComboBox
+    Friend WithEvents GroupBox2 As System.Windows.Forms.GroupBox
+    Friend WithEvents Button4 As System.Windows.Forms.Button
+    Friend WithEvents ViscosidadDinamica As System.Windows.Forms.TextBox
+    Friend WithEvents UdsViscosidadDinamica As System.Windows.Forms.ComboBox
+    Friend WithEvents GroupBox4 As System.Windows.Forms.GroupBox
+    Friend WithEvents Button6 As System.Windows.Forms.Button
+    Friend WithEvents FactorFriccion As System.Windows.Forms.Label
+    Friend WithEvents Label7 As System.Windows.Forms.Label
+    Friend WithEvents Rugosidad As System.Windows.Forms.TextBox
+    Friend WithEvents LabelRugosidad As System.Windows.Forms.Label
+    Friend WithEvents Label2 As System.Windows.Forms.Label
+    Friend WithEvents GroupBox5 As System.Windows.Forms.GroupBox
+    Friend WithEvents Label14 As System.Windows.Forms.Label
+    Friend WithEvents Label13 As System.Windows.Forms.Label
+    Friend WithEvents Label6 As System.Windows.Forms.Label
+    Friend WithEvents Label31 As System.Windows.Forms.Label
+    Friend WithEvents Label12 As System.Windows.Forms.Label
+    Friend WithEvents Label8 As System.Windows.Forms.Label
+    Friend WithEvents Label30 As System.Windows.Forms.Label
+    Friend WithEvents Label11 As System.Windows.Forms.Label
+    Friend WithEvents ComboBox3 As System.Windows.Forms.ComboBox
+    Friend WithEvents Label9 As System.Windows.Forms.Label
+    Friend WithEvents Label10 As System.Windows.Forms.Label
+    Friend WithEvents Label16 As System.Windows.Forms.Label
+    Friend WithEvents UdsPresion As System.Windows.Forms.ComboBox
+    Friend WithEvents Longitud As System.Windows.Forms.TextBox
+    Friend WithEvents Label17 As System.Windows.Forms.Label
+    Friend WithEvents Tabs As System.Windows.Forms.TabControl
+    Friend WithEvents Bomba As System.Windows.Forms.TabPage
+    Friend WithEvents CheckBox1 As System.Windows.Forms.CheckBox
+    Friend WithEvents Label38 As System.Windows.Forms.Label
+    Friend WithEvents Label37 As System.Windows.Forms.Label
+    Friend WithEvents Label36 As System.Windows.Forms.Label
+    Friend WithEvents Y4 As System.Windows.Forms.TextBox
+    Friend WithEvents X4 As System.Windows.Forms.TextBox
+    Friend WithEvents Y3 As System.Windows.Forms.TextBox
+    Friend WithEvents X3 As System.Windows.Forms.TextBox
+    Friend WithEvents Y2 As System.Windows.Forms.TextBox
+    Friend WithEvents X2 As System.Windows.Forms.TextBox
+    Friend WithEvents Y1 As System.Windows.Forms.TextBox
+    Friend WithEvents X1 As System.Windows.Forms.TextBox
+    Friend WithEvents Y0 As System.Windows.Forms.TextBox
+    Friend WithEvents X0 As System.Windows.Forms.TextBox
+    Friend WithEvents Label29 As System.Windows.Forms.Label
+    Friend WithEvents CheckBoxBombaDesnivel As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBoxBombaAccesorios As System.Windows.Forms.CheckBox
+    Friend WithEvents Label35 As System.Windows.Forms.Label
+    Friend WithEvents Label34 As System.Windows.Forms.Label
+    Friend WithEvents Label33 As System.Windows.Forms.Label
+    Friend WithEvents Label32 As System.Windows.Forms.Label
+    Friend WithEvents GraficoBombaHmax As System.Windows.Forms.TextBox
+    Friend WithEvents GraficoBombaHmin As System.Windows.Forms.TextBox
+    Friend WithEvents GraficoBombaQMax As System.Windows.Forms.TextBox
+    Friend WithEvents GraficoBombaQMin As System.Windows.Forms.TextBox
+    Friend WithEvents Button3 As System.Windows.Forms.Button
+    Friend WithEvents Label28 As System.Windows.Forms.Label
+    Friend WithEvents TabPage1 As System.Windows.Forms.TabPage
+    Friend WithEvents RichTextBox11 As System.Windows.Forms.RichTextBox
+    Friend WithEvents RichTextBox9 As System.Windows.Forms.RichTextBox
+    Friend WithEvents RichTextBox8 As System.Windows.Forms.RichTextBox
+    Friend WithEvents RichTextBox7 As System.Windows.Forms.RichTextBox
+    Friend WithEvents RichTextBox6 As System.Windows.Forms.RichTextBox
+    Friend WithEvents RichTextBox5 As System.Windows.Forms.RichTextBox
+    Friend WithEvents RichTextBox4 As System.Windows.Forms.RichTextBox
+    Friend WithEvents RichTextBox3 As System.Windows.Forms.RichTextBox
+    Friend WithEvents RichTextBox2 As System.Windows.Forms.RichTextBox
+    Friend WithEvents ToolTip1 As System.Windows.Forms.ToolTip
 End Class

@@ -335,7 +335,7 @@ L0:
     ''' The default units match the units calcular converts to, so entered values pass through
     ''' unchanged.
     ''' </summary>
-    Private Sub Form1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Form1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         ComboBox1.Text = "m3/h"
         ComboBox2.Text = "kg/m3"
         UdsViscosidadDinamica.Text = "Pa·s"

@@ -1,0 +1,20 @@
+''' <summary>
+''' Values shared by L_Flow, ViscosidadCinematica and Grafico_Diametro. calcular clears and refills
+''' them on every run; the units are those calcular converts to (kg/m3, Pa·s, m2/s, mm, m3/h, m/s,
+''' mbar per metre, and metres for the fittings).
+''' </summary>
+Module VariablesPublicas
+    Public Vdin As Double
+    Public Vcin As Double
+    Public dens As Double
+    Public Public_Rugosidad As Double
+    Public Public_diametro As Double
+    Public Public_Reynolds As Double
+    Public Public_Q As Double
+    Public Public_V As Double
+    Public Public_ffriccion As Double
+    Public Public_PCargaMetro As Double
+    Public Public_PCargaAccesorios As Double
+    Public GraficoSeleccionado As Integer
+    Public Public_AdvertenciaZonacrítica As Boolean
+End Module
