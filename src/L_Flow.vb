@@ -519,9 +519,8 @@ L0:
         Elevacion.BackColor = Color.LightCoral
     End Sub
 
-    Private Sub Button6_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
-
-
+    Private Sub Button6_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button6.Click
+        Rugosidades.Show()
     End Sub
 
     Private Sub ChartDiametro_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
@@ -571,6 +570,19 @@ L0:
         Grafico_Diametro.ShowDialog()
         Grafico_Diametro.Label1.Text = "PÉRDIDA DE CARGA - DIÁMETRO INTERNO"
 
+    End Sub
+
+    ''' <summary>
+    ''' Empties the inputs typed on the main tab. The diameter stays, since it is read-only in the
+    ''' demo.
+    ''' </summary>
+    Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2.Click
+        Q.Text = ""
+        Densidad.Text = ""
+        ViscosidadDinamica.Text = ""
+        Rugosidad.Text = ""
+        Longitud.Text = ""
+        calcular()
     End Sub
 
     Private Sub GroupBox5_Enter(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles GroupBox5.Enter
