@@ -585,6 +585,14 @@ L0:
         calcular()
     End Sub
 
+    Private Sub Button8_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button8.Click
+        ' The empty row at the end of the grid is not a fitting and cannot be removed.
+        For Each fila As DataGridViewRow In DataGridView1.SelectedRows
+            If Not fila.IsNewRow Then DataGridView1.Rows.Remove(fila)
+        Next
+        calcular()
+    End Sub
+
     Private Sub GroupBox5_Enter(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles GroupBox5.Enter
 
     End Sub
