@@ -593,6 +593,24 @@ L0:
         calcular()
     End Sub
 
+    Private Sub Button_Caudal_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button_Caudal.Click
+        GraficoSeleccionado = 2
+        Grafico_Diametro.Close()
+        Grafico_Diametro.ShowDialog()
+    End Sub
+
+    Private Sub Button_Rugosidad_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button_Rugosidad.Click
+        GraficoSeleccionado = 3
+        Grafico_Diametro.Close()
+        Grafico_Diametro.ShowDialog()
+    End Sub
+
+    Private Sub Button_Viscosidad_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button_Viscosidad.Click
+        GraficoSeleccionado = 4
+        Grafico_Diametro.Close()
+        Grafico_Diametro.ShowDialog()
+    End Sub
+
     Private Sub GroupBox5_Enter(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles GroupBox5.Enter
 
     End Sub
