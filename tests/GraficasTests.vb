@@ -1,0 +1,77 @@
+Imports System.Windows.Forms.DataVisualization.Charting
+
+''' <summary>
+''' Grafico_Diametro as the GRÁFICAS buttons open it, on 10 m3/h of water over 100 m of 35 mm pipe.
+''' The turbulent curve uses Colebrook–White: 27.58 mbar/m, 28.126 m over the length.
+''' </summary>
+Public Class GraficasTests
+    Inherits Programa
+
+    Private Function Abrir(ByVal seleccionado As Integer) As Grafico_Diametro
+        Datos("10", "1000", "0.001", "0.046", "100")
+        GraficoSeleccionado = seleccionado
+        Formularios.Grafico_Diametro.Show()
+        Return Formularios.Grafico_Diametro
+    End Function
+
+    ''' <summary>
+    ''' The loss at the point of the series nearest x, which lies within 0.1 % of x.
+    ''' </summary>
+    Private Shared Function Punto(ByVal serie As Series, ByVal x As Double) As Double
+        Dim cercano As DataPoint = serie.Points.OrderBy(Function(p) Math.Abs(p.XValue - x)).First()
+        Assert.InRange(cercano.XValue, 0.999 * x, 1.001 * x)
+        Return cercano.YValues(0)
+    End Function
+
+    <Theory>
+    <InlineData(1, 35.0, "Diámetro, mm")>
+    <InlineData(2, 10.0, "Caudal, m3/h")>
+    <InlineData(3, 0.046, "Rugosidad, mm")>
+    <InlineData(4, 0.001, "Viscosidad Dinámica, Pa·s")>
+    Sub Perdida_de_carga_frente_a_cada_variable(ByVal seleccionado As Integer, ByVal actual As Double, ByVal titulo As String)
+        Dim area As ChartArea = Abrir(seleccionado).ChartDiametro.ChartAreas(0)
+        Dim turbulento As Series = Formularios.Grafico_Diametro.ChartDiametro.Series("Turbulento")
+        Assert.Equal(titulo, area.AxisX.Title)
+        Assert.Equal("Pérdida de carga, m", area.AxisY.Title)
+        Cerca(28.126, Punto(turbulento, actual))
+        ' The range runs from 75 % to 125 % of the current value, rounded to the axis step.
+        Assert.InRange(turbulento.Points.First().XValue, 0.74 * actual, 0.81 * actual)
+        Assert.InRange(turbulento.Points.Last().XValue, 1.18 * actual, 1.26 * actual)
+        Assert.True(turbulento.Points.Last().YValues(0) < turbulento.Points.First().YValues(0) Xor seleccionado <> 1)
+        Assert.Equal(0, Formularios.Grafico_Diametro.ChartDiametro.Series("Total").Points.Count)
+    End Sub
+
+    <Fact>
+    Sub En_unidades_de_presion()
+        Dim grafico As Grafico_Diametro = Abrir(1)
+        grafico.CheckBox2.Checked = True
+        grafico.ComboBox3.Text = "bar"
+        grafico.Button6.PerformClick()
+        Assert.Equal("Pérdida de carga, bar", grafico.ChartDiametro.ChartAreas(0).AxisY.Title)
+        Cerca(2.7582, Punto(grafico.ChartDiametro.Series("Turbulento"), 35))
+    End Sub
+
+    <Fact>
+    Sub Con_la_elevacion()
+        Principal.Elevacion.Text = "10"
+        Dim grafico As Grafico_Diametro = Abrir(1)
+        Cerca(10, Punto(grafico.ChartDiametro.Series("Elevacion"), 35))
+        Cerca(38.126, Punto(grafico.ChartDiametro.Series("Total"), 35))
+
+        grafico.CheckBoxElevacion.Checked = False
+        grafico.Button6.PerformClick()
+        Assert.Equal(0, grafico.ChartDiametro.Series("Elevacion").Points.Count)
+        Assert.Equal(0, grafico.ChartDiametro.Series("Total").Points.Count)
+    End Sub
+
+    <Fact>
+    Sub La_barra_de_rango_cambia_el_eje_al_actualizar()
+        Dim grafico As Grafico_Diametro = Abrir(1)
+        grafico.HScrollBar2.Value = 200
+        grafico.Button6.PerformClick()
+        Assert.Equal(70, grafico.ChartDiametro.ChartAreas(0).AxisX.Maximum)
+        Dim turbulento As Series = grafico.ChartDiametro.Series("Turbulento")
+        Assert.InRange(turbulento.Points.Last().XValue, 69, 70.001)
+        Assert.True(turbulento.Points.Last().YValues(0) < Punto(turbulento, 26))
+    End Sub
+End Class
