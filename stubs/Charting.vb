@@ -64,9 +64,10 @@ Namespace System.Windows.Forms.DataVisualization.Charting
             Dim area As ChartArea = ChartAreas(0)
 
             ' An axis without Minimum or Maximum takes them from the points; Y also reaches down to 0.
+            ' A point whose value is not a finite number (NaN at zero flow) is left out, as empty.
             Dim xs As New List(Of Double), ys As New List(Of Double)
             For Each s As Series In Series
-                For Each p As DataPoint In s.Points
+                For Each p As DataPoint In s.Points.Where(AddressOf Dibujable)
                     xs.Add(p.XValue)
                     ys.Add(p.YValues(0))
                 Next
@@ -104,10 +105,7 @@ Namespace System.Windows.Forms.DataVisualization.Charting
             For n = 0 To Series.Count - 1
                 Dim s As Series = Series(n)
                 If s.Color.IsEmpty Then s.Color = Paleta(n Mod Paleta.Length)
-                Dim puntos(s.Points.Count - 1) As PointF
-                For i = 0 To s.Points.Count - 1
-                    puntos(i) = New PointF(aX(s.Points(i).XValue), aY(s.Points(i).YValues(0)))
-                Next
+                Dim puntos() As PointF = s.Points.Where(AddressOf Dibujable).Select(Function(p) New PointF(aX(p.XValue), aY(p.YValues(0)))).ToArray()
                 If s.ChartType = SeriesChartType.Point Then
                     Dim r As Single = Math.Max(s.MarkerSize, 5)
                     Using pincel As New SolidBrush(s.Color)
@@ -144,6 +142,10 @@ Namespace System.Windows.Forms.DataVisualization.Charting
                 End If
             Next
         End Sub
+
+        Private Shared Function Dibujable(ByVal p As DataPoint) As Boolean
+            Return Not (Double.IsNaN(p.YValues(0)) Or Double.IsInfinity(p.YValues(0)))
+        End Function
 
         Private Shared Function Extremo(ByVal fijado As Double, ByVal valores As List(Of Double), ByVal maximo As Boolean) As Double
             If Not Double.IsNaN(fijado) Or valores.Count = 0 Then Return fijado
