@@ -416,6 +416,8 @@ L0:
     End Sub
 
     Private Sub ComboBox1_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ComboBox1.SelectedIndexChanged, ComboBox2.SelectedIndexChanged, ComboBox3.SelectedIndexChanged, UdsViscosidadDinamica.SelectedIndexChanged, UdsPresion.SelectedIndexChanged
+        ' The pump's flows on the BOMBA tab are in the flow unit of the main tab.
+        BombaUdsCaudal.Text = ComboBox1.Text
         calcular()
     End Sub
 
@@ -609,6 +611,11 @@ L0:
         GraficoSeleccionado = 4
         Grafico_Diametro.Close()
         Grafico_Diametro.ShowDialog()
+    End Sub
+
+    Private Sub Button3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button3.Click
+        Grafico_Bomba.Close()
+        Grafico_Bomba.ShowDialog()
     End Sub
 
     Private Sub GroupBox5_Enter(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles GroupBox5.Enter
