@@ -106,7 +106,7 @@ Public Class Grafico_Bomba
             HAccesoriosSimulation = Calc_Acces(L_Flow.Diametro.Text, ConversionUds.UdsConversion_Caudal(CaudalPtoRecta, L_Flow.BombaUdsCaudal.Text, "m3/h"))
 
             ' This only controls plotting. The fitting loss is added to the total in every case.
-            If L_Flow.CheckBoxBombaDesnivel.Checked Then
+            If L_Flow.CheckBoxBombaAccesorios.Checked Then
                 Chart1.Series("Accesorios").Points.AddXY(CaudalPtoRecta, HAccesoriosSimulation)
                 Chart1.Series("Accesorios").IsVisibleInLegend = True
             End If
