@@ -1,0 +1,45 @@
+Imports System.Windows.Forms.DataVisualization.Charting
+
+''' <summary>
+''' Grafico_Bomba, from the BOMBA tab's fields (the tab itself leaves once the main tab is entered).
+''' </summary>
+Public Class BombaTests
+    Inherits Programa
+
+    <Fact>
+    Sub Punto_de_trabajo_donde_se_cortan_la_curva_de_la_bomba_y_la_del_sistema()
+        ' Pump H = 40 - 0.05·Q² through its three points; system: 10 m of elevation plus 20 m of
+        ' 35 mm pipe carrying water. They cross at 16.925 m3/h and 25.68 m; the sweep from 0 to
+        ' 30 m3/h (1.5 times the flow) in 400 steps finds it up to one step of 0.075 later.
+        Principal.Elevacion.Text = "10"
+        Datos("20", "1000", "0.001", "0.046", "20")
+        Principal.X0.Text = "0"
+        Principal.Y0.Text = "40"
+        Principal.X1.Text = "10"
+        Principal.Y1.Text = "35"
+        Principal.X2.Text = "20"
+        Principal.Y2.Text = "20"
+        Principal.CheckBoxBombaAccesorios.Checked = True
+        Dim grafico As Grafico_Bomba = Formularios.Grafico_Bomba
+        grafico.Show()
+
+        Assert.Equal("Q (m3/h)", grafico.Label4.Text)
+        Dim series As SeriesCollection = grafico.Chart1.Series
+        Dim punto As DataPoint = series("PtoTrabajo").Points.Single()
+        Assert.InRange(punto.XValue, 16.925, 16.925 + 0.075)
+        Cerca(25.68, punto.YValues(0), 0.01)
+        Assert.Matches("^Caudal=1[67]\.?\d* m3/h\. Altura=25\.\d m\.$", grafico.DescripciónPtoTrabajo.Text)
+
+        Assert.Equal(3, series("Puntos").Points.Count)
+        Dim bomba As DataPoint = series("CurvaBomba").Points.OrderBy(Function(p) Math.Abs(p.XValue - 10)).First()
+        Cerca(35, bomba.YValues(0), 0.002)
+        Cerca(40, series("CurvaBomba").Points.First().YValues(0), 0.000001)
+        Assert.InRange(series("CurvaBomba").Points.Last().XValue, 19.9, 20)
+        Cerca(10, series("Total").Points(1).YValues(0))
+        Cerca(31.697, series("Total").Points.First(Function(p) p.XValue >= 20).YValues(0), 0.002)
+        ' Only the curves whose boxes are ticked are drawn beside the system curve.
+        Assert.NotEmpty(series("Accesorios").Points)
+        Assert.Empty(series("Elevacion").Points)
+        Assert.Empty(series("Turbulento").Points)
+    End Sub
+End Class
