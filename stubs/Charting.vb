@@ -58,7 +58,7 @@ Namespace System.Windows.Forms.DataVisualization.Charting
 
         Protected Overrides Sub OnPaint(ByVal e As PaintEventArgs)
             MyBase.OnPaint(e)
-            Dim marco As New Rectangle(70, 15, Width - 90, Height - 65)
+            Dim marco As New Rectangle(80, 15, Width - 100, Height - 65)
             If ChartAreas.Count = 0 Or marco.Width < 10 Or marco.Height < 10 Then Return
             Dim g As Graphics = e.Graphics
             Dim area As ChartArea = ChartAreas(0)
@@ -91,11 +91,11 @@ Namespace System.Windows.Forms.DataVisualization.Charting
                 For i = 0 To CInt(Math.Floor((y1 - y0) / paso + 0.000001))
                     Dim py As Single = aY(y0 + i * paso)
                     g.DrawLine(lapiz, marco.Left, py, marco.Right, py)
-                    g.DrawString((y0 + i * paso).ToString("G4"), Font, texto, 5, py - 7)
+                    g.DrawString((y0 + i * paso).ToString("G4"), Font, texto, 25, py - 7)
                 Next
                 g.DrawRectangle(Pens.Black, marco)
                 g.DrawString(area.AxisX.Title, Font, texto, marco.Left + marco.Width \ 2 - 60, marco.Bottom + 22)
-                g.TranslateTransform(marco.Left - 55, marco.Top + marco.Height \ 2 + 60)
+                g.TranslateTransform(3, marco.Top + marco.Height \ 2 + 60)
                 g.RotateTransform(-90)
                 g.DrawString(area.AxisY.Title, Font, texto, 0, 0)
                 g.ResetTransform()
@@ -152,10 +152,12 @@ Namespace System.Windows.Forms.DataVisualization.Charting
             Return If(maximo, valores.Max(), valores.Min())
         End Function
 
-        ' The axis interval when it gives a readable number of lines, else a tenth of the range.
+        ' The axis interval when it gives a readable number of lines, else a round step of 1, 2 or
+        ' 5 times a power of ten that gives about ten.
         Private Shared Function Paso_Eje(ByVal intervalo As Double, ByVal rango As Double) As Double
             If intervalo > 0 And rango / intervalo <= 40 Then Return intervalo
-            Return rango / 10
+            Dim potencia As Double = 10 ^ Math.Floor(Math.Log10(rango / 10))
+            Return potencia * {1, 2, 5, 10}.First(Function(m) rango / (m * potencia) <= 12)
         End Function
 
         Private Shared Function Trazo(ByVal estilo As ChartDashStyle) As DashStyle
