@@ -1,6 +1,6 @@
 ' Stand-in for Microsoft.VisualBasic.PowerPacks.Printing.PrintForm, which cannot be had here. It
-' draws the form into a bitmap and prints that through a PrintDocument with these PrinterSettings
-' and DocumentName, to a preview or to the printer, as PrintAction says.
+' draws the form, as it stands on the screen, into a bitmap and prints that through a PrintDocument
+' with these PrinterSettings and DocumentName, to a preview or to the printer, as PrintAction says.
 Imports System.ComponentModel
 Imports System.Drawing
 Imports System.Drawing.Printing
@@ -36,13 +36,20 @@ Namespace Microsoft.VisualBasic.PowerPacks.Printing
         End Sub
 
         Public Sub Print()
-            Dim imagen As New Bitmap(Form.Width, Form.Height)
-            Form.DrawToBitmap(imagen, New Rectangle(0, 0, Form.Width, Form.Height))
+            ' The form as it stands on the screen, which is why the callers repaint it first.
+            Dim imagen As New Bitmap(Form.ClientSize.Width, Form.ClientSize.Height)
+            Using g As Graphics = Graphics.FromImage(imagen)
+                g.CopyFromScreen(Form.PointToScreen(Point.Empty), Point.Empty, Form.ClientSize)
+            End Using
             Using documento As New PrintDocument
                 documento.DocumentName = DocumentName
                 documento.PrinterSettings = PrinterSettings
                 documento.DefaultPageSettings = PrinterSettings.DefaultPageSettings
-                AddHandler documento.PrintPage, Sub(s, e) e.Graphics.DrawImage(imagen, e.MarginBounds.Location)
+                ' Scaled down, in its proportions, where it is larger than the page within its margins.
+                AddHandler documento.PrintPage, Sub(s, e)
+                                                    Dim escala As Single = Math.Min(1, Math.Min(e.MarginBounds.Width / imagen.Width, e.MarginBounds.Height / imagen.Height))
+                                                    e.Graphics.DrawImage(imagen, e.MarginBounds.X, e.MarginBounds.Y, imagen.Width * escala, imagen.Height * escala)
+                                                End Sub
                 If PrintAction = PrintAction.PrintToPreview Then
                     Using vista As New PrintPreviewDialog
                         vista.Document = documento
