@@ -595,20 +595,12 @@ L0:
         calcular()
     End Sub
 
-    Private Sub Button_Caudal_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button_Caudal.Click
-        GraficoSeleccionado = 2
-        Grafico_Diametro.Close()
-        Grafico_Diametro.ShowDialog()
-    End Sub
-
-    Private Sub Button_Rugosidad_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button_Rugosidad.Click
-        GraficoSeleccionado = 3
-        Grafico_Diametro.Close()
-        Grafico_Diametro.ShowDialog()
-    End Sub
-
-    Private Sub Button_Viscosidad_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button_Viscosidad.Click
-        GraficoSeleccionado = 4
+    ''' <summary>
+    ''' Opens the flow (2), roughness (3) or viscosity (4) chart the way Button12_Click opens the
+    ''' diameter one.
+    ''' </summary>
+    Private Sub Button_Graficas_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button_Caudal.Click, Button_Rugosidad.Click, Button_Viscosidad.Click
+        GraficoSeleccionado = Array.IndexOf({Button_Caudal, Button_Rugosidad, Button_Viscosidad}, sender) + 2
         Grafico_Diametro.Close()
         Grafico_Diametro.ShowDialog()
     End Sub
