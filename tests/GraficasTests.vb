@@ -1,7 +1,7 @@
 Imports System.Windows.Forms.DataVisualization.Charting
 
 ''' <summary>
-''' Grafico_Diametro as the GRÁFICAS buttons open it, on 10 m3/h of water over 100 m of 35 mm pipe.
+''' Grafico_Diametro, from the GRÁFICAS buttons or shown as they show it, on 10 m3/h of water over 100 m of 35 mm pipe.
 ''' The turbulent curve uses Colebrook–White: 27.58 mbar/m, 28.126 m over the length.
 ''' </summary>
 Public Class GraficasTests
@@ -11,6 +11,23 @@ Public Class GraficasTests
         Datos("10", "1000", "0.001", "0.046", "100")
         GraficoSeleccionado = seleccionado
         Formularios.Grafico_Diametro.Show()
+        Return Formularios.Grafico_Diametro
+    End Function
+
+    ''' <summary>
+    ''' Clicks a chart button on the GRÁFICAS tab. The chart opens as a modal dialog, which a timer
+    ''' closes once it is drawn; the closed form keeps its series.
+    ''' </summary>
+    Private Function Pulsar(ByVal boton As Button) As Grafico_Diametro
+        Datos("10", "1000", "0.001", "0.046", "100")
+        Principal.Tabs.SelectedTab = Principal.Graficas
+        Dim cierre As New Timer With {.Interval = 200}
+        AddHandler cierre.Tick, Sub()
+                                    cierre.Stop()
+                                    Formularios.Grafico_Diametro.Close()
+                                End Sub
+        cierre.Start()
+        boton.PerformClick()
         Return Formularios.Grafico_Diametro
     End Function
 
@@ -29,8 +46,11 @@ Public Class GraficasTests
     <InlineData(3, 0.046, "Rugosidad, mm")>
     <InlineData(4, 0.001, "Viscosidad Dinámica, Pa·s")>
     Sub Perdida_de_carga_frente_a_cada_variable(ByVal seleccionado As Integer, ByVal actual As Double, ByVal titulo As String)
-        Dim area As ChartArea = Abrir(seleccionado).ChartDiametro.ChartAreas(0)
-        Dim turbulento As Series = Formularios.Grafico_Diametro.ChartDiametro.Series("Turbulento")
+        Dim boton As Button = {Principal.Button_Diametro, Principal.Button_Caudal, Principal.Button_Rugosidad, Principal.Button_Viscosidad}(seleccionado - 1)
+        Dim grafico As Grafico_Diametro = Pulsar(boton)
+        Assert.Equal(seleccionado, GraficoSeleccionado)
+        Dim area As ChartArea = grafico.ChartDiametro.ChartAreas(0)
+        Dim turbulento As Series = grafico.ChartDiametro.Series("Turbulento")
         Assert.Equal(titulo, area.AxisX.Title)
         Assert.Equal("Pérdida de carga, m", area.AxisY.Title)
         Cerca(28.126, Punto(turbulento, actual))
@@ -38,7 +58,7 @@ Public Class GraficasTests
         Assert.InRange(turbulento.Points.First().XValue, 0.74 * actual, 0.81 * actual)
         Assert.InRange(turbulento.Points.Last().XValue, 1.18 * actual, 1.26 * actual)
         Assert.True(turbulento.Points.Last().YValues(0) < turbulento.Points.First().YValues(0) Xor seleccionado <> 1)
-        Assert.Equal(0, Formularios.Grafico_Diametro.ChartDiametro.Series("Total").Points.Count)
+        Assert.Equal(0, grafico.ChartDiametro.Series("Total").Points.Count)
     End Sub
 
     <Fact>
