@@ -1,7 +1,7 @@
 ''' <summary>
-''' Values shared by L_Flow, ViscosidadCinematica and Grafico_Diametro. calcular clears and refills
-''' them on every run; the units are those calcular converts to (kg/m3, Pa·s, m2/s, mm, m3/h, m/s,
-''' mbar per metre, and metres for the fittings).
+''' Values shared by L_Flow, ViscosidadCinematica and Grafico_Diametro. calcular refills the
+''' physical ones in the units it converts to: kg/m3, Pa·s, m2/s, mm, m3/h and m/s; the fittings'
+''' loss is in metres.
 ''' </summary>
 Module VariablesPublicas
     Public Vdin As Double
