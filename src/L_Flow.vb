@@ -615,6 +615,7 @@ L0:
     End Sub
 
     Private Sub BotonNuevoAccesorio_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BotonNuevoAccesorio.Click
+        SeleccionAccesorio.Close()
         SeleccionAccesorio.ShowDialog()
     End Sub
 

@@ -10,17 +10,26 @@ Public Class AccesoriosTests
     End Sub
 
     ''' <summary>
-    ''' Adds a fitting through SeleccionAccesorio: a catalogue entry by its place in the list, or
-    ''' one of the user's own with a K or a Kv.
+    ''' Adds a fitting through "Añadir Accesorio": a catalogue entry by its place in the list, or
+    ''' one of the user's own with a K or a Kv. The dialog is modal, so a timer fills in what is
+    ''' given, and only that, once it shows, and accepts it.
     ''' </summary>
-    Private Sub Anadir(ByVal posicion As Integer, ByVal cantidad As String, Optional ByVal k As String = "", Optional ByVal kv As String = "")
-        Dim dialogo As SeleccionAccesorio = Formularios.SeleccionAccesorio
-        dialogo.Show()
-        dialogo.ListBox1.SelectedIndex = posicion
-        dialogo.FactorK.Text = k
-        dialogo.Kv.Text = kv
-        dialogo.Cantidad.Text = cantidad
-        dialogo.Button1.PerformClick()
+    Private Sub Anadir(ByVal posicion As Integer, ByVal cantidad As String, Optional ByVal k As String = "", Optional ByVal kv As String = "", Optional ByVal descripcion As String = "")
+        Principal.Tabs.SelectedTab = Principal.Accesorios
+        Dim relleno As New Timer With {.Interval = 50}
+        AddHandler relleno.Tick, Sub()
+                                     Dim dialogo As SeleccionAccesorio = Formularios.SeleccionAccesorio
+                                     If Not dialogo.Visible Then Exit Sub
+                                     relleno.Stop()
+                                     If posicion >= 0 Then dialogo.ListBox1.SelectedIndex = posicion
+                                     If k <> "" Then dialogo.FactorK.Text = k
+                                     If kv <> "" Then dialogo.Kv.Text = kv
+                                     If descripcion <> "" Then dialogo.Descripcion.Text = descripcion
+                                     dialogo.Cantidad.Text = cantidad
+                                     dialogo.Button1.PerformClick()
+                                 End Sub
+        relleno.Start()
+        Principal.BotonNuevoAccesorio.PerformClick()
     End Sub
 
     Private Function Celda(ByVal fila As Integer, ByVal columna As Integer) As Object
@@ -51,6 +60,14 @@ Public Class AccesoriosTests
         ' Kv: (Q/Kv)² bar for water, 1 bar here, that is 100000/(1000·9.81) = 10.194 m.
         Cerca(10.194, Celda(1, 5))
         Cerca(0.6375 + 10.194, Principal.PCargaAccesorios.Text)
+    End Sub
+
+    <Fact>
+    Sub Cada_apertura_del_dialogo_empieza_vacia()
+        Anadir(-1, "1", k:="2.5", descripcion:="Filtro")
+        Anadir(1, "1")
+        Assert.Equal({"2", "Codo estándar 45°"}, {CStr(Celda(1, 0)), CStr(Celda(1, 1))})
+        Assert.Equal(3, Principal.DataGridView1.Rows.Count)
     End Sub
 
     <Fact>
