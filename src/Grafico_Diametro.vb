@@ -27,6 +27,8 @@ Public Class Grafico_Diametro
 		Dim cantidad As Double
 		Dim CargaRes As Double
 		For np = 0 To L_Flow.DataGridView1.Rows.Count - 1
+			FactOK = 0
+			CargaRes = 0
 			' An empty code cell counts as code 0, and only positive codes get a K from
 			' FUNCION_FactorK.
 			If CStr(L_Flow.DataGridView1.Rows(np).Cells(0).Value) > "" Then

@@ -570,6 +570,7 @@ L0:
         GraficoSeleccionado = 1
         Grafico_Diametro.Close()
         Grafico_Diametro.ShowDialog()
+        calcular()
         Grafico_Diametro.Label1.Text = "PÉRDIDA DE CARGA - DIÁMETRO INTERNO"
 
     End Sub
@@ -603,6 +604,7 @@ L0:
         GraficoSeleccionado = Array.IndexOf({Button_Caudal, Button_Rugosidad, Button_Viscosidad}, sender) + 2
         Grafico_Diametro.Close()
         Grafico_Diametro.ShowDialog()
+        calcular()
     End Sub
 
     Private Sub Button3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button3.Click

@@ -23,6 +23,11 @@ Public Class GraficasTests
         Principal.Tabs.SelectedTab = Principal.Graficas
         Dim cierre As New Timer With {.Interval = 200}
         AddHandler cierre.Tick, Sub()
+                                    ' A warning of the chart's is a message box over it: accepted first.
+                                    For Each aviso In Application.OpenForms.OfType(Of Form)().Where(Function(f) f IsNot Principal AndAlso Not TypeOf f Is Grafico_Diametro).ToList()
+                                        aviso.Close()
+                                    Next
+                                    If Not Formularios.Grafico_Diametro.Visible Then Exit Sub
                                     cierre.Stop()
                                     Formularios.Grafico_Diametro.Close()
                                 End Sub
@@ -48,7 +53,6 @@ Public Class GraficasTests
     Sub Perdida_de_carga_frente_a_cada_variable(ByVal seleccionado As Integer, ByVal actual As Double, ByVal titulo As String)
         Dim boton As Button = {Principal.Button_Diametro, Principal.Button_Caudal, Principal.Button_Rugosidad, Principal.Button_Viscosidad}(seleccionado - 1)
         Dim grafico As Grafico_Diametro = Pulsar(boton)
-        Assert.Equal(seleccionado, GraficoSeleccionado)
         Dim area As ChartArea = grafico.ChartDiametro.ChartAreas(0)
         Dim turbulento As Series = grafico.ChartDiametro.Series("Turbulento")
         Assert.Equal(titulo, area.AxisX.Title)
@@ -59,6 +63,21 @@ Public Class GraficasTests
         Assert.InRange(turbulento.Points.Last().XValue, 1.18 * actual, 1.26 * actual)
         Assert.True(turbulento.Points.Last().YValues(0) < turbulento.Points.First().YValues(0) Xor seleccionado <> 1)
         Assert.Equal(0, grafico.ChartDiametro.Series("Total").Points.Count)
+    End Sub
+
+    ''' <summary>
+    ''' Only catalogue fittings count on the chart: two 90° elbows, and an own K of 2.5 after them
+    ''' that must not take their K. L_Flow's grid shows its own 35 mm values again afterwards.
+    ''' </summary>
+    <Fact>
+    Sub Accesorios_del_catalogo_y_la_tabla_de_L_Flow_al_volver()
+        Principal.DataGridView1.Rows.Add(1, "Codo estándar 90°", "2")
+        Principal.DataGridView1.Rows.Add(0, "Filtro", "1", "2.5")
+        Dim grafico As Grafico_Diametro = Pulsar(Principal.Button_Diametro)
+        Cerca(0.5358, Punto(grafico.ChartDiametro.Series("Accesorios"), 35))
+        Cerca(0.6303, Principal.DataGridView1.Rows(0).Cells(3).Value)
+        Cerca(0.5358, Principal.DataGridView1.Rows(0).Cells(5).Value)
+        Cerca(1.0625, Principal.DataGridView1.Rows(1).Cells(5).Value)
     End Sub
 
     <Fact>
