@@ -477,9 +477,9 @@ Public Class Grafico_Diametro
 			CargaAccesorios = Calcular_Accesorios(dia, Publica_Qpantalla)
             ' Dynamic viscosity in Pa·s divided by density in kg/m3 gives the kinematic viscosity
             ' in m²/s for the Reynolds number.
-            TotalAccesorios = FUNCION_REYNOLDS(FUNCION_VELOCIDAD(dia, CDbl(L_Flow.Q.Text)), dia, UdsConversion_ViscosidadDinamica(Vdinamica, L_Flow.UdsViscosidadDinamica.Text, "Pa·s") / Publica_DensidadPantalla)
-            CargaTrectoTurb = Funidades * FUNCION_PCarga_por_tRecto_turbulento(Publica_Qpantalla, Publica_DensidadPantalla, Vdinamica, dia, Publica_RugosidadPantalla, Publica_LongitudPantalla)
-            CargaTrectoLam = Funidades * FUNCION_PCarga_por_tRecto_laminar(Publica_Qpantalla, Publica_DensidadPantalla, Vdinamica, dia, Publica_RugosidadPantalla, Publica_LongitudPantalla)
+            TotalAccesorios = FUNCION_REYNOLDS(FUNCION_VELOCIDAD(dia, Publica_Qpantalla), dia, UdsConversion_ViscosidadDinamica(Vdinamica, L_Flow.UdsViscosidadDinamica.Text, "Pa·s") / Publica_DensidadPantalla)
+            CargaTrectoTurb = Funidades * FUNCION_PCarga_por_tRecto_turbulento(Publica_Qpantalla, Publica_DensidadPantalla, UdsConversion_ViscosidadDinamica(Vdinamica, L_Flow.UdsViscosidadDinamica.Text, "Pa·s"), dia, Publica_RugosidadPantalla, Publica_LongitudPantalla)
+            CargaTrectoLam = Funidades * FUNCION_PCarga_por_tRecto_laminar(Publica_Qpantalla, Publica_DensidadPantalla, UdsConversion_ViscosidadDinamica(Vdinamica, L_Flow.UdsViscosidadDinamica.Text, "Pa·s"), dia, Publica_RugosidadPantalla, Publica_LongitudPantalla)
 
             If CheckBoxElevacion.Checked And CDbl(L_Flow.Elevacion.Text) <> 0 Then
                 PerdidaCelevacion = Funidades * CDbl(L_Flow.Elevacion.Text) * 9.80655 * Publica_DensidadPantalla / 100

@@ -18,8 +18,8 @@ Public Class GraficasTests
     ''' Clicks a chart button on the GRÁFICAS tab. The chart opens as a modal dialog, which a timer
     ''' closes once it is drawn; the closed form keeps its series.
     ''' </summary>
-    Private Function Pulsar(ByVal boton As Button) As Grafico_Diametro
-        Datos("10", "1000", "0.001", "0.046", "100")
+    Private Function Pulsar(ByVal boton As Button, Optional ByVal viscosidad As String = "0.001") As Grafico_Diametro
+        Datos("10", "1000", viscosidad, "0.046", "100")
         Principal.Tabs.SelectedTab = Principal.Graficas
         Dim cierre As New Timer With {.Interval = 200}
         AddHandler cierre.Tick, Sub()
@@ -63,6 +63,13 @@ Public Class GraficasTests
         Assert.InRange(turbulento.Points.Last().XValue, 1.18 * actual, 1.26 * actual)
         Assert.True(turbulento.Points.Last().YValues(0) < turbulento.Points.First().YValues(0) Xor seleccionado <> 1)
         Assert.Equal(0, grafico.ChartDiametro.Series("Total").Points.Count)
+    End Sub
+
+    <Fact>
+    Sub Viscosidad_en_cp_se_calcula_en_Pa_s()
+        Principal.UdsViscosidadDinamica.Text = "cp"
+        Dim grafico As Grafico_Diametro = Pulsar(Principal.Button_Viscosidad, "1")
+        Cerca(28.126, Punto(grafico.ChartDiametro.Series("Turbulento"), 1))
     End Sub
 
     ''' <summary>
