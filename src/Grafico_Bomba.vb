@@ -174,7 +174,7 @@ Public Class Grafico_Bomba
 
         '************
         densidadms = ConversionUds.UdsConversion_Densidad(L_Flow.Densidad.Text, L_Flow.ComboBox2.Text, "kg/m3") 'UdsConversion_Densidad()
-        caudalMS = ConversionUds.UdsConversion_Caudal(caudal, L_Flow.BombaUdsCaudal.Text, "m3/h") 'UdsConversion_Caudal()
+        caudalMS = caudal ' Its caller hands it the flow in m3/h.
 
 
         '*****************************************************************'

@@ -6,6 +6,18 @@ Imports System.Windows.Forms.DataVisualization.Charting
 Public Class BombaTests
     Inherits Programa
 
+    ''' <summary>
+    ''' The pump's three points, flow and head, on the BOMBA tab.
+    ''' </summary>
+    Private Sub Curva(ByVal x0 As String, ByVal y0 As String, ByVal x1 As String, ByVal y1 As String, ByVal x2 As String, ByVal y2 As String)
+        Principal.X0.Text = x0
+        Principal.Y0.Text = y0
+        Principal.X1.Text = x1
+        Principal.Y1.Text = y1
+        Principal.X2.Text = x2
+        Principal.Y2.Text = y2
+    End Sub
+
     <Fact>
     Sub Punto_de_trabajo_donde_se_cortan_la_curva_de_la_bomba_y_la_del_sistema()
         ' Pump H = 40 - 0.05·Q² through its three points; system: 10 m of elevation plus 20 m of
@@ -13,12 +25,7 @@ Public Class BombaTests
         ' 30 m3/h (1.5 times the flow) in 400 steps finds it up to one step of 0.075 later.
         Principal.Elevacion.Text = "10"
         Datos("20", "1000", "0.001", "0.046", "20")
-        Principal.X0.Text = "0"
-        Principal.Y0.Text = "40"
-        Principal.X1.Text = "10"
-        Principal.Y1.Text = "35"
-        Principal.X2.Text = "20"
-        Principal.Y2.Text = "20"
+        Curva("0", "40", "10", "35", "20", "20")
         Principal.CheckBoxBombaAccesorios.Checked = True
         Dim grafico As Grafico_Bomba = Formularios.Grafico_Bomba
         grafico.Show()
@@ -41,5 +48,18 @@ Public Class BombaTests
         Assert.NotEmpty(series("Accesorios").Points)
         Assert.Empty(series("Elevacion").Points)
         Assert.Empty(series("Turbulento").Points)
+    End Sub
+
+    <Fact>
+    Sub Kv_en_litros_por_segundo()
+        ' A Kv 10 valve at 2 l/s (7.2 m3/h) loses (0.72)² bar, 5.284 m of water.
+        Principal.ComboBox1.Text = "l/s"
+        Datos("2", "1000", "0.001", "0.046", "20")
+        Principal.DataGridView1.Rows.Add(0, "Válvula", "1", "", "10")
+        Curva("0", "12", "1", "10", "2", "4")
+        Principal.CheckBoxBombaAccesorios.Checked = True
+        Formularios.Grafico_Bomba.Show()
+        Dim valvula As DataPoint = Formularios.Grafico_Bomba.Chart1.Series("Accesorios").Points.OrderBy(Function(p) Math.Abs(p.XValue - 2)).First()
+        Cerca(5.284 * (valvula.XValue / 2) ^ 2, valvula.YValues(0))
     End Sub
 End Class
