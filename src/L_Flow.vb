@@ -392,7 +392,7 @@ L0:
         Calcular_Accesorios()
     End Sub
 
-    Private Sub Q_LostFocus(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Diametro.LostFocus, Rugosidad.LostFocus, Q.LostFocus, Densidad.LostFocus, ViscosidadDinamica.LostFocus, Longitud.LostFocus
+    Private Sub Q_LostFocus(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Diametro.LostFocus, Rugosidad.LostFocus, Q.LostFocus, Densidad.LostFocus, ViscosidadDinamica.LostFocus, Longitud.LostFocus, Elevacion.LostFocus
         calcular()
 
     End Sub
@@ -415,7 +415,7 @@ L0:
 
     End Sub
 
-    Private Sub ComboBox1_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ComboBox1.SelectedIndexChanged, ComboBox2.SelectedIndexChanged, ComboBox3.SelectedIndexChanged, UdsViscosidadDinamica.SelectedIndexChanged, UdsPresion.SelectedIndexChanged
+    Private Sub ComboBox1_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ComboBox1.SelectedIndexChanged, ComboBox2.SelectedIndexChanged, ComboBox3.SelectedIndexChanged, UdsViscosidadDinamica.SelectedIndexChanged, UdsPresion.SelectedIndexChanged, ComboBox4.SelectedIndexChanged, ComboBox5.SelectedIndexChanged, ComboBox6.SelectedIndexChanged
         ' The pump's flows on the BOMBA tab are in the flow unit of the main tab.
         BombaUdsCaudal.Text = ComboBox1.Text
         calcular()

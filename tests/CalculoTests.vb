@@ -78,14 +78,22 @@ Public Class CalculoTests
         Cerca(28.361, Principal.Label6.Text)
     End Sub
 
+    ''' <summary>
+    ''' The DESNIVEL tab recomputes when the elevation is left and when its units change.
+    ''' </summary>
     <Fact>
     Sub Desnivel_suma_la_elevacion_a_la_perdida_total()
-        Principal.Elevacion.Text = "10"
-        Principal.ComboBox4.Text = "bar"
         Datos("10", "1000", "0.001", "0.046", "100")
-        Cerca(0.980665, Principal.PCdesnivel.Text)
+        Principal.Tabs.SelectedTab = Principal.TabPage3
+        Principal.Elevacion.Focus()
+        Principal.Elevacion.Text = "10"
+        Principal.ComboBox4.Focus()
+        Cerca(980.665, Principal.PCdesnivel.Text)
         Cerca(38.361, Principal.PC_TOTAL_m.Text)
-        Cerca(3761.9, Principal.PC_TOTAL.Text)
+        Principal.ComboBox4.Text = "bar"
+        Principal.ComboBox6.Text = "bar"
+        Cerca(0.980665, Principal.PCdesnivel.Text)
+        Cerca(3.7619, Principal.PC_TOTAL.Text)
     End Sub
 
     <Fact>
