@@ -470,16 +470,18 @@ Public Class Grafico_Diametro
 
 		Dim tamano As Double ' Para el bucle
 		Dim Vdinamica As Double
+		Dim VdinamicaPas As Double
 
 		tamano = (Dfinal - Dinicial) / 100
 
 		For Vdinamica = Dinicial To Dfinal Step tamano
 			CargaAccesorios = Calcular_Accesorios(dia, Publica_Qpantalla)
+            VdinamicaPas = UdsConversion_ViscosidadDinamica(Vdinamica, L_Flow.UdsViscosidadDinamica.Text, "Pa·s")
             ' Dynamic viscosity in Pa·s divided by density in kg/m3 gives the kinematic viscosity
             ' in m²/s for the Reynolds number.
-            TotalAccesorios = FUNCION_REYNOLDS(FUNCION_VELOCIDAD(dia, Publica_Qpantalla), dia, UdsConversion_ViscosidadDinamica(Vdinamica, L_Flow.UdsViscosidadDinamica.Text, "Pa·s") / Publica_DensidadPantalla)
-            CargaTrectoTurb = Funidades * FUNCION_PCarga_por_tRecto_turbulento(Publica_Qpantalla, Publica_DensidadPantalla, UdsConversion_ViscosidadDinamica(Vdinamica, L_Flow.UdsViscosidadDinamica.Text, "Pa·s"), dia, Publica_RugosidadPantalla, Publica_LongitudPantalla)
-            CargaTrectoLam = Funidades * FUNCION_PCarga_por_tRecto_laminar(Publica_Qpantalla, Publica_DensidadPantalla, UdsConversion_ViscosidadDinamica(Vdinamica, L_Flow.UdsViscosidadDinamica.Text, "Pa·s"), dia, Publica_RugosidadPantalla, Publica_LongitudPantalla)
+            TotalAccesorios = FUNCION_REYNOLDS(FUNCION_VELOCIDAD(dia, Publica_Qpantalla), dia, VdinamicaPas / Publica_DensidadPantalla)
+            CargaTrectoTurb = Funidades * FUNCION_PCarga_por_tRecto_turbulento(Publica_Qpantalla, Publica_DensidadPantalla, VdinamicaPas, dia, Publica_RugosidadPantalla, Publica_LongitudPantalla)
+            CargaTrectoLam = Funidades * FUNCION_PCarga_por_tRecto_laminar(Publica_Qpantalla, Publica_DensidadPantalla, VdinamicaPas, dia, Publica_RugosidadPantalla, Publica_LongitudPantalla)
 
             If CheckBoxElevacion.Checked And CDbl(L_Flow.Elevacion.Text) <> 0 Then
                 PerdidaCelevacion = Funidades * CDbl(L_Flow.Elevacion.Text) * 9.80655 * Publica_DensidadPantalla / 100
