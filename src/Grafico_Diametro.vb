@@ -336,7 +336,7 @@ Public Class Grafico_Diametro
 
 	''' <summary>
 	''' The X axis is in L_Flow's flow units. Each point is converted to m3/h for the Reynolds
-	''' number and the straight-pipe losses.
+	''' number, the straight-pipe and the fittings losses.
 	''' </summary>
 	Function PCarga_Caudal(ByVal Funidades)
 
@@ -373,7 +373,7 @@ Public Class Grafico_Diametro
 		For caudal = Dinicial To Dfinal Step tamano
             Caudalm3h = UdsConversion_Caudal(caudal, L_Flow.ComboBox1.Text, "m3/h")
 
-			CargaAccesorios = Calcular_Accesorios(dia, caudal)
+			CargaAccesorios = Calcular_Accesorios(dia, Caudalm3h)
 
             TotalAccesorios = FUNCION_REYNOLDS(FUNCION_VELOCIDAD(dia, Caudalm3h), dia, Vcin)
 

@@ -87,6 +87,17 @@ Public Class GraficasTests
         Cerca(1.0625, Principal.DataGridView1.Rows(1).Cells(5).Value)
     End Sub
 
+    ''' <summary>
+    ''' The flow chart in l/s: its fittings curve at the current flow is L_Flow's own total.
+    ''' </summary>
+    <Fact>
+    Sub Accesorios_frente_al_caudal_en_l_s()
+        Principal.ComboBox1.Text = "l/s"
+        Principal.DataGridView1.Rows.Add(1, "Codo estándar 90°", "2")
+        Dim grafico As Grafico_Diametro = Pulsar(Principal.Button_Caudal)
+        Cerca(CDbl(Principal.PCargaAccesorios.Text), Punto(grafico.ChartDiametro.Series("Accesorios"), 10))
+    End Sub
+
     <Fact>
     Sub En_unidades_de_presion()
         Dim grafico As Grafico_Diametro = Abrir(1)
