@@ -208,7 +208,7 @@ Public Class Grafico_Bomba
 
             If L_Flow.DataGridView1.Rows(kk).Cells(4).Value > "0" Then
                 ' A row whose cells 3 and 4 are both positive adds both terms.
-                PcargaLoc = PcargaLoc + (caudalMS ^ 2) / (dia ^ 2) * densidadms * dTraza / 1000 * (100000 / (L_Flow.Densidad.Text * 9.81))  '***************** SE DIVIDE POR 2g SIN CONVERTIR A PASCALES (BARES)
+                PcargaLoc = PcargaLoc + (caudalMS ^ 2) / (dia ^ 2) * densidadms * dTraza / 1000 * (100000 / (densidadms * 9.81))  '***************** SE DIVIDE POR 2g SIN CONVERTIR A PASCALES (BARES)
             End If
             '''''''''''''''''''''''''''''''''''''''''''''''''
         Next

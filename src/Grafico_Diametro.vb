@@ -56,9 +56,8 @@ Public Class Grafico_Diametro
 		Next
 
 		' sum is a head in metres; multiplying by g·rho/100 gives mbar. For example, 1 m with 1000
-		' kg/m3 gives 98.07 mbar. The density comes from this form's Densidad box as filled on
-		' load.
-		Return sum * 9.80655 * CDbl(Densidad.Text) / 100
+		' kg/m3 gives 98.07 mbar. The density is Publica_DensidadPantalla, in kg/m3.
+		Return sum * 9.80655 * Publica_DensidadPantalla / 100
 	End Function
 
 #End Region

@@ -290,7 +290,7 @@ Partial Public Class L_Flow
             ' run.
             If Var_factorTotaltuberia > 0 Then
                 'Si es un tramo recto de tubería, no aplicar si el código correspone a un fitting
-                Var_PCARGA_metro_Accesorios = (ConversionUds.UdsConversion_Caudal(Q.Text, ComboBox1.Text, "m3/h") ^ 2) / (Var_factorTotaltuberia ^ 2) * ConversionUds.UdsConversion_Densidad(Densidad.Text, ComboBox2.Text, "kg/m3") * Var_numeroAccesorios / 1000 * (100000 / (CDbl(Densidad.Text) * 9.81))
+                Var_PCARGA_metro_Accesorios = (ConversionUds.UdsConversion_Caudal(Q.Text, ComboBox1.Text, "m3/h") ^ 2) / (Var_factorTotaltuberia ^ 2) * ConversionUds.UdsConversion_Densidad(Densidad.Text, ComboBox2.Text, "kg/m3") * Var_numeroAccesorios / 1000 * (100000 / (ConversionUds.UdsConversion_Densidad(Densidad.Text, ComboBox2.Text, "kg/m3") * 9.81))
             End If
 
             DataGridView1.Rows(i).Cells(5).Value = FuncionesVariasGenerales.FORMATEA_NUMERO_TOTALDIGITOS(Var_PCARGA_metro_Accesorios, 4)
@@ -301,7 +301,7 @@ Partial Public Class L_Flow
 
         PCargaAccesorios.Text = FuncionesVariasGenerales.FORMATEA_NUMERO_TOTALDIGITOS(Var_PCargaMetroResultadosAccesorios, 4)
         ' Head in metres × 9.81 × ρ gives Pa. Example: 0.306 m with ρ 1000 gives about 3002 Pa.
-        Label18.Text = FuncionesVariasGenerales.FORMATEA_NUMERO_TOTALDIGITOS(ConversionUds.UdsConversion_Presion(Var_PCargaMetroResultadosAccesorios * 9.81 * CDbl(Densidad.Text), "Pa", ComboBox5.Text), 4)
+        Label18.Text = FuncionesVariasGenerales.FORMATEA_NUMERO_TOTALDIGITOS(ConversionUds.UdsConversion_Presion(Var_PCargaMetroResultadosAccesorios * 9.81 * ConversionUds.UdsConversion_Densidad(Densidad.Text, ComboBox2.Text, "kg/m3"), "Pa", ComboBox5.Text), 4)
 
         Public_PCargaAccesorios = Var_PCargaMetroResultadosAccesorios
 

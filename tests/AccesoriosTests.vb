@@ -62,6 +62,20 @@ Public Class AccesoriosTests
         Cerca(0.6375 + 10.194, Principal.PCargaAccesorios.Text)
     End Sub
 
+    ''' <summary>
+    ''' The same water as 1 g/ml: elbows 0.5358 m, Kv 20 (0.5)² bar = 2.548 m.
+    ''' </summary>
+    <Fact>
+    Sub Densidad_en_g_ml_da_las_mismas_perdidas()
+        Principal.ComboBox2.Text = "g/ml"
+        Datos("10", "1", "0.001", "0.046", "100")
+        Anadir(0, "2")
+        Anadir(-1, "1", kv:="20")
+        Cerca(2.548, Celda(1, 5))
+        Cerca(302.6, Principal.Label18.Text)
+        Cerca(31.445, Principal.PC_TOTAL_m.Text)
+    End Sub
+
     <Fact>
     Sub Cada_apertura_del_dialogo_empieza_vacia()
         Anadir(-1, "1", k:="2.5", descripcion:="Filtro")

@@ -50,11 +50,14 @@ Public Class BombaTests
         Assert.Empty(series("Turbulento").Points)
     End Sub
 
-    <Fact>
-    Sub Kv_en_litros_por_segundo()
+    <Theory>
+    <InlineData("kg/m3", "1000")>
+    <InlineData("g/ml", "1")>
+    Sub Kv_en_litros_por_segundo(ByVal unidad As String, ByVal densidad As String)
         ' A Kv 10 valve at 2 l/s (7.2 m3/h) loses (0.72)² bar, 5.284 m of water.
         Principal.ComboBox1.Text = "l/s"
-        Datos("2", "1000", "0.001", "0.046", "20")
+        Principal.ComboBox2.Text = unidad
+        Datos("2", densidad, "0.001", "0.046", "20")
         Principal.DataGridView1.Rows.Add(0, "Válvula", "1", "", "10")
         Curva("0", "12", "1", "10", "2", "4")
         Principal.CheckBoxBombaAccesorios.Checked = True

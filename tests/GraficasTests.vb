@@ -18,8 +18,8 @@ Public Class GraficasTests
     ''' Clicks a chart button on the GRÁFICAS tab. The chart opens as a modal dialog, which a timer
     ''' closes once it is drawn; the closed form keeps its series.
     ''' </summary>
-    Private Function Pulsar(ByVal boton As Button, Optional ByVal viscosidad As String = "0.001") As Grafico_Diametro
-        Datos("10", "1000", viscosidad, "0.046", "100")
+    Private Function Pulsar(ByVal boton As Button, Optional ByVal viscosidad As String = "0.001", Optional ByVal densidad As String = "1000") As Grafico_Diametro
+        Datos("10", densidad, viscosidad, "0.046", "100")
         Principal.Tabs.SelectedTab = Principal.Graficas
         Dim cierre As New Timer With {.Interval = 200}
         AddHandler cierre.Tick, Sub()
@@ -85,6 +85,14 @@ Public Class GraficasTests
         Cerca(0.6303, Principal.DataGridView1.Rows(0).Cells(3).Value)
         Cerca(0.5358, Principal.DataGridView1.Rows(0).Cells(5).Value)
         Cerca(1.0625, Principal.DataGridView1.Rows(1).Cells(5).Value)
+    End Sub
+
+    <Fact>
+    Sub Accesorios_con_la_densidad_en_g_ml()
+        Principal.ComboBox2.Text = "g/ml"
+        Principal.DataGridView1.Rows.Add(1, "Codo estándar 90°", "2")
+        Dim grafico As Grafico_Diametro = Pulsar(Principal.Button_Diametro, densidad:="1")
+        Cerca(0.5358, Punto(grafico.ChartDiametro.Series("Accesorios"), 35))
     End Sub
 
     ''' <summary>
