@@ -577,9 +577,10 @@ L0:
 
     ''' <summary>
     ''' Empties the inputs typed on the main tab. The diameter stays, since it is read-only in the
-    ''' demo.
+    ''' demo. Reynolds is cleared too, and the transition-zone dialog re-armed.
     ''' </summary>
     Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2.Click
+        Public_AdvertenciaZonacrítica = False
         Q.Text = ""
         Densidad.Text = ""
         ViscosidadDinamica.Text = ""

@@ -134,15 +134,21 @@ Public Class CalculoTests
         Assert.False(tabla.Visible)
     End Sub
 
+    ''' <summary>
+    ''' After the transition-zone dialog, the clear button blanks Reynolds too, and the next flow in
+    ''' the transition zone opens the dialog again.
+    ''' </summary>
     <Fact>
     Sub Borrar_vacia_los_datos_menos_el_diametro_demo()
-        Datos("10", "1000", "0.001", "0.046", "100")
+        Datos("0.3", "1000", "0.001", "0.046", "1")
+        Formularios.SeleccionTipoFlujo.Button1.PerformClick()
         Principal.Button2.PerformClick()
         Assert.Equal({"", "", "", "", ""}, {Principal.Q.Text, Principal.Densidad.Text, Principal.ViscosidadDinamica.Text, Principal.Rugosidad.Text, Principal.Longitud.Text})
         Assert.Equal("35", Principal.Diametro.Text)
-        Assert.Equal("", Principal.Velocidad.Text)
-        Assert.Equal("", Principal.Label8.Text)
+        Assert.Equal({"", "", ""}, {Principal.Velocidad.Text, Principal.Reynolds.Text, Principal.Label8.Text})
         Assert.False(Principal.Button_Diametro.Enabled)
+        Datos("0.3", "1000", "0.001", "0.046", "1")
+        Assert.True(Formularios.SeleccionTipoFlujo.Visible)
     End Sub
 
     <Fact>
