@@ -123,6 +123,9 @@ Partial Public Class L_Flow
                 TipoFlujo.Text = "Zona de transición"
                 TipoFlujo.ForeColor = Color.LightCoral
             End If
+        Else
+            ' With no Reynolds number to show, the one kept by the flag goes too, which re-arms it.
+            Reynolds.Text = ""
         End If
         'Fin Calcular Reynolds
 
@@ -577,10 +580,9 @@ L0:
 
     ''' <summary>
     ''' Empties the inputs typed on the main tab. The diameter stays, since it is read-only in the
-    ''' demo. Reynolds is cleared too, and the transition-zone dialog re-armed.
+    ''' demo.
     ''' </summary>
     Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2.Click
-        Public_AdvertenciaZonacrítica = False
         Q.Text = ""
         Densidad.Text = ""
         ViscosidadDinamica.Text = ""
