@@ -303,7 +303,8 @@ Partial Public Class L_Flow
         Next
 
         PCargaAccesorios.Text = FuncionesVariasGenerales.FORMATEA_NUMERO_TOTALDIGITOS(Var_PCargaMetroResultadosAccesorios, 4)
-        ' Head in metres × 9.81 × ρ gives Pa. Example: 0.306 m with ρ 1000 gives about 3002 Pa.
+        ' Head in metres × 9.81 × ρ gives Pa, with ρ converted from ComboBox2's unit to kg/m3.
+        ' Example: 0.306 m with ρ 1000 kg/m3 (or 1 g/ml) gives about 3002 Pa.
         Label18.Text = FuncionesVariasGenerales.FORMATEA_NUMERO_TOTALDIGITOS(ConversionUds.UdsConversion_Presion(Var_PCargaMetroResultadosAccesorios * 9.81 * ConversionUds.UdsConversion_Densidad(Densidad.Text, ComboBox2.Text, "kg/m3"), "Pa", ComboBox5.Text), 4)
 
         Public_PCargaAccesorios = Var_PCargaMetroResultadosAccesorios
