@@ -268,10 +268,12 @@ Public Class Grafico_Bomba
         End If
 
         ' This automatic scale runs from zero to 1.5 times the design value, truncated. Q = 40
-        ' gives 60, and 12.7 m gives Int(19.05) = 19.
+        ' gives 60, and 12.7 m gives Int(19.05) = 19. A flow under 2/3 keeps its fraction, since
+        ' truncating would give 0: 0.5 gives 0.75.
         If L_Flow.CheckBox1.Checked = True Then
             qmin = 0
             qmax = Int(L_Flow.Q.Text * 1.5)
+            If qmax = 0 Then qmax = L_Flow.Q.Text * 1.5
             hmin = 0
             hmax = Int(L_Flow.PC_TOTAL_m.Text * 1.5)
 
@@ -282,16 +284,17 @@ Public Class Grafico_Bomba
         If L_Flow.Y0.Text > hmax Then hmax = L_Flow.Y0.Text
 
         ' The sweep step is derived from these limits, so they have to be set before
-        ' CalcularBomba.
-        If qmin > -1 And qmax > 0 And hmin > -1 And hmax > 0 Then
+        ' CalcularBomba, with the maximum flow above the minimum or the step is 0 or less.
+        If qmin > -1 And qmax > 0 And qmax > qmin And hmin > -1 And hmax > 0 Then
             Chart1.ChartAreas(0).AxisX.Minimum = qmin
             Chart1.ChartAreas(0).AxisX.Maximum = qmax
             Chart1.ChartAreas(0).AxisY.Minimum = hmin
             Chart1.ChartAreas(0).AxisY.Maximum = hmax
         Else
-            MsgBox("Deben definirse valores positivos para los límites de las escalas de los ejes")
-            '***ESTO PARA QUE LA EJECUCIÓN TOTAL
-            Stop
+            MsgBox("Deben definirse valores positivos para los límites de las escalas de los ejes, con el caudal máximo mayor que el mínimo")
+            ' The chart closes undrawn, and the limits can be corrected on the BOMBA tab.
+            Me.Close()
+            Exit Sub
         End If
 
         'CALIBRAR LA ESCALA DEL EJE X ****************

@@ -18,6 +18,26 @@ Public Class BombaTests
         Principal.Y2.Text = y2
     End Sub
 
+    ''' <summary>
+    ''' Opens the pump chart; a timer accepts and counts the message box that refuses its scale.
+    ''' </summary>
+    Private Function Abrir(ByRef avisos As Integer) As Grafico_Bomba
+        Dim cuenta As Integer
+        Dim cierre As New Timer With {.Interval = 200}
+        AddHandler cierre.Tick, Sub()
+                                    For Each aviso In Application.OpenForms.OfType(Of Form)().Where(Function(f) f IsNot Principal AndAlso Not TypeOf f Is Grafico_Bomba).ToList()
+                                        cuenta += 1
+                                        aviso.Close()
+                                    Next
+                                End Sub
+        cierre.Start()
+        Dim grafico As Grafico_Bomba = Formularios.Grafico_Bomba
+        grafico.Show()
+        cierre.Stop()
+        avisos = cuenta
+        Return grafico
+    End Function
+
     <Fact>
     Sub Punto_de_trabajo_donde_se_cortan_la_curva_de_la_bomba_y_la_del_sistema()
         ' Pump H = 40 - 0.05·Q² through its three points; system: 10 m of elevation plus 20 m of
@@ -64,5 +84,43 @@ Public Class BombaTests
         Formularios.Grafico_Bomba.Show()
         Dim valvula As DataPoint = Formularios.Grafico_Bomba.Chart1.Series("Accesorios").Points.OrderBy(Function(p) Math.Abs(p.XValue - 2)).First()
         Cerca(5.284 * (valvula.XValue / 2) ^ 2, valvula.YValues(0))
+    End Sub
+
+    ''' <summary>
+    ''' The automatic scale of a flow under 2/3 keeps 1.5 times the flow, not its whole part 0.
+    ''' Pump H = 12 - 20·Q² against 10 m of elevation: they cross near 0.32 m3/h.
+    ''' </summary>
+    <Fact>
+    Sub Escala_automatica_de_un_caudal_pequeno()
+        Principal.Elevacion.Text = "10"
+        Datos("0.5", "1000", "0.001", "0.046", "20")
+        Curva("0", "12", "0.3", "10.2", "0.6", "4.8")
+        Dim avisos As Integer
+        Dim grafico As Grafico_Bomba = Abrir(avisos)
+        Assert.Equal(0, avisos)
+        Assert.Equal(0.75, grafico.Chart1.ChartAreas(0).AxisX.Maximum)
+        Assert.InRange(grafico.Chart1.Series("PtoTrabajo").Points.Single().XValue, 0.31, 0.33)
+    End Sub
+
+    ''' <summary>
+    ''' Limits typed on the BOMBA tab: a negative one, or a maximum flow equal to the minimum,
+    ''' bring a message and close the chart undrawn.
+    ''' </summary>
+    <Theory>
+    <InlineData("-5", "30")>
+    <InlineData("10", "10")>
+    Sub Limites_de_escala_no_validos(ByVal qmin As String, ByVal qmax As String)
+        Datos("20", "1000", "0.001", "0.046", "20")
+        Curva("0", "40", "10", "35", "20", "20")
+        Principal.CheckBox1.Checked = False
+        Principal.GraficoBombaQMin.Text = qmin
+        Principal.GraficoBombaQMax.Text = qmax
+        Principal.GraficoBombaHmin.Text = "0"
+        Principal.GraficoBombaHmax.Text = "50"
+        Dim avisos As Integer
+        Dim grafico As Grafico_Bomba = Abrir(avisos)
+        Assert.Equal(1, avisos)
+        Assert.False(grafico.Visible)
+        Assert.Empty(grafico.Chart1.Series("Total").Points)
     End Sub
 End Class
