@@ -256,7 +256,7 @@ Public Class Grafico_Diametro
 	''' <summary>
 	''' Plots only the turbulent, fittings, elevation and total curves. Diameter and flow are fixed,
 	''' so the fitting loss is computed once before the loop and the Reynolds number is the same at
-	''' every point. The roughness must be non-zero, or the step is 0 and the loop never ends.
+	''' every point. A roughness of zero, as for a smooth pipe, gives its one point.
 	''' </summary>
 	Function Pcarga_Rugosidad(ByVal Funidades)
 
@@ -285,6 +285,7 @@ Public Class Grafico_Diametro
 		Dim tamano As Double
 		Dim Rugosidad As Double
 		tamano = (Dfinal - Dinicial) / 100
+		If tamano = 0 Then tamano = 1
 
 		CargaAccesorios = Calcular_Accesorios(Publica_DiametroPantalla, Publica_Qpantalla)
 		For Rugosidad = Dinicial To Dfinal Step tamano
@@ -368,6 +369,9 @@ Public Class Grafico_Diametro
 		Dim Caudalm3h As Double
 
 		tamano = CInt((Dfinal - Dinicial) * 10 / 10) / 50
+		' A small flow can round both ends to the same whole number (2 gives 2 and 2), and a step
+		' of 0 would never end the loop: that range gives its one point.
+		If tamano = 0 Then tamano = 1
 
 		For caudal = Dinicial To Dfinal Step tamano
             Caudalm3h = UdsConversion_Caudal(caudal, L_Flow.ComboBox1.Text, "m3/h")
@@ -440,7 +444,7 @@ Public Class Grafico_Diametro
 
 	''' <summary>
 	''' The X axis is in L_Flow's viscosity units, with ticks every tenth of the span and a point
-	''' every hundredth. The viscosity must be non-zero, or the step is 0 and the loop never ends.
+	''' every hundredth. A viscosity of zero gives its one point.
 	''' </summary>
 	Function PCarga_Viscosidad(ByVal Funidades)
 
@@ -472,6 +476,7 @@ Public Class Grafico_Diametro
 		Dim VdinamicaPas As Double
 
 		tamano = (Dfinal - Dinicial) / 100
+		If tamano = 0 Then tamano = 1
 
 		For Vdinamica = Dinicial To Dfinal Step tamano
 			CargaAccesorios = Calcular_Accesorios(dia, Publica_Qpantalla)
@@ -670,7 +675,8 @@ Public Class Grafico_Diametro
 		Publica_DiametroPantalla = CDbl(L_Flow.Diametro.Text)
 		Publica_RugosidadPantalla = CDbl(L_Flow.Rugosidad.Text)
 		Publica_LongitudPantalla = CDbl(L_Flow.Longitud.Text)
-		Publica_PerdidaCPantalla = UdsConversion_Presion(CDbl(L_Flow.Label8.Text), ComboBox3.Text, "mbar")
+		' L_Flow leaves the pipe loss blank for a smooth pipe (roughness 0) in turbulent flow.
+		Publica_PerdidaCPantalla = UdsConversion_Presion(If(L_Flow.Label8.Text = "", 0, CDbl(L_Flow.Label8.Text)), ComboBox3.Text, "mbar")
 
         Publica_udsQpantalla = L_Flow.ComboBox1.Text
 

@@ -18,8 +18,8 @@ Public Class GraficasTests
     ''' Clicks a chart button on the GRÁFICAS tab. The chart opens as a modal dialog, which a timer
     ''' closes once it is drawn; the closed form keeps its series.
     ''' </summary>
-    Private Function Pulsar(ByVal boton As Button, Optional ByVal viscosidad As String = "0.001", Optional ByVal densidad As String = "1000") As Grafico_Diametro
-        Datos("10", densidad, viscosidad, "0.046", "100")
+    Private Function Pulsar(ByVal boton As Button, Optional ByVal viscosidad As String = "0.001", Optional ByVal densidad As String = "1000", Optional ByVal caudal As String = "10", Optional ByVal rugosidad As String = "0.046") As Grafico_Diametro
+        Datos(caudal, densidad, viscosidad, rugosidad, "100")
         Principal.Tabs.SelectedTab = Principal.Graficas
         Dim cierre As New Timer With {.Interval = 200}
         AddHandler cierre.Tick, Sub()
@@ -63,6 +63,20 @@ Public Class GraficasTests
         Assert.InRange(turbulento.Points.Last().XValue, 1.18 * actual, 1.26 * actual)
         Assert.True(turbulento.Points.Last().YValues(0) < turbulento.Points.First().YValues(0) Xor seleccionado <> 1)
         Assert.Equal(0, grafico.ChartDiametro.Series("Total").Points.Count)
+    End Sub
+
+    ''' <summary>
+    ''' A range that rounds to nothing, 2 m3/h on the flow chart or a smooth pipe on the roughness
+    ''' one, draws its one point: Colebrook gives 1.3839 m and 21.797 m.
+    ''' </summary>
+    <Theory>
+    <InlineData(2, "2", "0.046", 2.0, 1.3839)>
+    <InlineData(3, "10", "0", 0.0, 21.797)>
+    Sub Un_rango_nulo_da_un_solo_punto(ByVal seleccionado As Integer, ByVal caudal As String, ByVal rugosidad As String, ByVal x As Double, ByVal perdida As Double)
+        Dim boton As Button = {Principal.Button_Caudal, Principal.Button_Rugosidad}(seleccionado - 2)
+        Dim turbulento As Series = Pulsar(boton, caudal:=caudal, rugosidad:=rugosidad).ChartDiametro.Series("Turbulento")
+        Assert.Equal(x, turbulento.Points.Single().XValue)
+        Cerca(perdida, turbulento.Points.Single().YValues(0))
     End Sub
 
     <Fact>
