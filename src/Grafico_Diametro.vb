@@ -192,8 +192,8 @@ Public Class Grafico_Diametro
 
 			If TotalAccesorios >= 4000 Then
 				' Here the fittings curve is gated by the loss shown on L_Flow, not by
-				' CargaAccesorios as in the other plots.
-				If CDbl(L_Flow.PCargaAccesorios.Text) > 0 Then
+				' CargaAccesorios as in the other plots. L_Flow leaves it blank when a row fails.
+				If If(L_Flow.PCargaAccesorios.Text = "", 0, CDbl(L_Flow.PCargaAccesorios.Text)) > 0 Then
 					ChartDiametro.Series("Accesorios").IsVisibleInLegend = True
 					ChartDiametro.Series("Accesorios").Points.AddXY(diam, Funidades * CargaAccesorios)
 				End If

@@ -235,8 +235,10 @@ Partial Public Class L_Flow
     Public Function Calcular_Accesorios()
 
         ' Any error, such as empty Q or Diametro text failing to convert, jumps to the end.
-        ' PCargaAccesorios.Text and Public_PCargaAccesorios then keep their previous values, and
-        ' only the rows already processed are updated.
+        ' PCargaAccesorios.Text is then blank and Public_PCargaAccesorios 0, as calcular leaves
+        ' its own results, and only the rows already processed are updated.
+        PCargaAccesorios.Text = ""
+        Public_PCargaAccesorios = 0
         On Error GoTo L0
         Dim Var_codigointernoAccesorio As Integer
         Dim Var_numeroAccesorios As Double

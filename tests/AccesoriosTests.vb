@@ -49,6 +49,12 @@ Public Class AccesoriosTests
         Cerca(0.7483, Principal.PCargaAccesorios.Text)
         Cerca(0.7483 * 9.81 * 1000 / 100, Principal.Label18.Text)
         Cerca(28.361 + 0.7483, Principal.PC_TOTAL_m.Text)
+
+        ' Without a flow the fittings loss is blank and leaves the total.
+        Principal.Q.Text = ""
+        Principal.calcular()
+        Assert.Equal("", Principal.PCargaAccesorios.Text)
+        Assert.Equal("0", Principal.PC_TOTAL_m.Text)
     End Sub
 
     <Fact>
