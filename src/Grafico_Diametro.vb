@@ -76,6 +76,9 @@ Public Class Grafico_Diametro
 		Dim cantidad As Double
 		Dim CargaRes As Double
 		For np = 0 To L_Flow.DataGridView1.Rows.Count - 1 - 1
+			FactOK = 0
+			k = 0
+			CargaRes = 0
 			If CStr(L_Flow.DataGridView1.Rows(np).Cells(0).Value) > "" Then
 				nnn = CType(L_Flow.DataGridView1.Rows(np).Cells(0).Value, Integer)
 			Else
@@ -87,7 +90,7 @@ Public Class Grafico_Diametro
                 FactOK = FUNCION_FactorK(nnn, CDbl(L_Flow.Diametro.Text))
             Else
                 If CStr(L_Flow.DataGridView1.Rows(np).Cells(3).Value) > "" Then
-                    FactOK = L_Flow.DataGridView1.Rows(np).Cells(2).Value
+                    FactOK = L_Flow.DataGridView1.Rows(np).Cells(3).Value
                 End If
                 If CStr(L_Flow.DataGridView1.Rows(np).Cells(4).Value) > "" Then
                     k = L_Flow.DataGridView1.Rows(np).Cells(4).Value
@@ -98,7 +101,7 @@ Public Class Grafico_Diametro
             End If
             ' When k is positive, its result replaces the K-based one for that row.
             If k > 0 Then
-                CargaRes = CDbl(Q.Text) ^ 2 / (k ^ 2 * 9.80665) * cantidad
+                CargaRes = caudal ^ 2 / (k ^ 2 * 9.80665) * cantidad
             End If
 			sum = sum + CargaRes
 		Next
