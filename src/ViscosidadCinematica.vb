@@ -5,7 +5,7 @@ Public Class ViscosidadCinematica
     End Sub
 
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
-        If dens > 0 And TextBox1.Text > "" Then
+        If dens > 0 And IsNumeric(TextBox1.Text) Then
             ' Multiplying before the unit conversion works because the conversion only scales; 1
             ' cSt at a density of 1000 kg/m3 gives 0.001 kg/m.s.
             Vdin = ConversionUds.UdsConversion_ViscosidadCinematica(TextBox1.Text * dens, UdsViscosidadCinematica.Text, "m2/s") 'kg/m.s
@@ -13,14 +13,15 @@ Public Class ViscosidadCinematica
         Else
             MsgBox("Se necesita un valor para la densidad")
             Me.Close()
+            Exit Sub
         End If
         L_Flow.UdsViscosidadDinamica.SelectedIndex = 0
         Me.Close()
     End Sub
     Private Sub TextBox1_KeyPress(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles TextBox1.KeyPress 'solo numeritos en viscosidad
         ' Backspace is always let through; any other key is dropped if it would leave the text
-        ' non-numeric.
-        If InStr(1, "0123456789,.-eE" & Chr(8), e.KeyChar) = 0 Or (e.KeyChar <> Chr(8) And Not IsNumeric(sender.text & e.KeyChar)) Then
+        ' non-numeric even with a digit after it, so "1e" on the way to "1e-6" is kept.
+        If InStr(1, "0123456789,.-eE" & Chr(8), e.KeyChar) = 0 Or (e.KeyChar <> Chr(8) And Not IsNumeric(sender.text & e.KeyChar & "0")) Then
             e.KeyChar = ""
         End If
         Dim esPunto As String = ","
