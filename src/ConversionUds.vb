@@ -232,7 +232,7 @@ Module ConversionUds
         If unidad_de = "L" Then dato2 = valor / 1
         If unidad_de = "in3" Then dato2 = valor / 61.0239824250931
         If unidad_de = "ft3" Then dato2 = valor / 0.035314662471285
-        If unidad_de = "US Gal" Then dato2 = valor / 0.263852242744063
+        If unidad_de = "US Gal" Then dato2 = valor / 0.264172052358148
         If unidad_de = "Imp Gal" Then dato2 = valor / 0.21978021978022
 
         'Ahora, desde L, lo llevo a unidades requeridas
@@ -241,7 +241,7 @@ Module ConversionUds
         If unidad_resultado = "L" Then dato1 = dato2 * 1
         If unidad_resultado = "in3" Then dato1 = dato2 * 61.0239824250931
         If unidad_resultado = "ft3" Then dato1 = dato2 * 0.035314662471285
-        If unidad_resultado = "US Gal" Then dato1 = dato2 * 0.263852242744063
+        If unidad_resultado = "US Gal" Then dato1 = dato2 * 0.264172052358148
         If unidad_resultado = "Imp Gal" Then dato1 = dato2 * 0.21978021978022
 
         ' Example: 2 ft3 gives 2 / 0.035314662471285, about 56.63 L.
