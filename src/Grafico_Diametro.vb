@@ -20,38 +20,38 @@ Public Class Grafico_Diametro
 	''' on L_Flow.
 	''' </summary>
 	Function Calcular_Accesorios(ByVal diametro As Double, caudal As Double)
-		Dim FactOK As Double
-		Dim k As Double
-		Dim nnn, np As Integer
+		Dim FactorK As Double
+		Dim Kv As Double
+		Dim codigo, fila As Integer
 		Dim sum As Double
 		Dim cantidad As Double
 		Dim CargaRes As Double
-		For np = 0 To L_Flow.DataGridView1.Rows.Count - 1
-			FactOK = 0
+		For fila = 0 To L_Flow.DataGridView1.Rows.Count - 1
+			FactorK = 0
 			CargaRes = 0
 			' An empty code cell counts as code 0, and only positive codes get a K from
 			' FUNCION_FactorK.
-			If CStr(L_Flow.DataGridView1.Rows(np).Cells(0).Value) > "" Then
-				nnn = CType(L_Flow.DataGridView1.Rows(np).Cells(0).Value, Integer)
+			If CStr(L_Flow.DataGridView1.Rows(fila).Cells(0).Value) > "" Then
+				codigo = CType(L_Flow.DataGridView1.Rows(fila).Cells(0).Value, Integer)
 			Else
-				nnn = 0
+				codigo = 0
 			End If
-			cantidad = L_Flow.DataGridView1.Rows(np).Cells(2).Value
-			Dim FACT1 As Double = FUNCION_VELOCIDAD(diametro, caudal)
-			If nnn > 0 Then
-				FactOK = FUNCION_FactorK(nnn, diametro)
-				L_Flow.DataGridView1.Rows(np).Cells(3).Value = (FORMATEA_NUMERO_TOTALDIGITOS(FactOK, 4))
+			cantidad = L_Flow.DataGridView1.Rows(fila).Cells(2).Value
+			Dim velocidad As Double = FUNCION_VELOCIDAD(diametro, caudal)
+			If codigo > 0 Then
+				FactorK = FUNCION_FactorK(codigo, diametro)
+				L_Flow.DataGridView1.Rows(fila).Cells(3).Value = (FORMATEA_NUMERO_TOTALDIGITOS(FactorK, 4))
 			End If
 
-			If FactOK > 0 Then
+			If FactorK > 0 Then
 				' Head per row = K·v²/(2g)·quantity. For example, K 0.5 at 2 m/s with 2 units
 				' gives 0.5·4/19.61·2 = 0.204 m.
-				CargaRes = FactOK * FACT1 ^ 2 / (2 * 9.80665) * cantidad
+				CargaRes = FactorK * velocidad ^ 2 / (2 * 9.80665) * cantidad
 			End If
-			If k > 0 Then
-				CargaRes = caudal ^ 2 / (k ^ 2 * 9.80665) * cantidad
+			If Kv > 0 Then
+				CargaRes = caudal ^ 2 / (Kv ^ 2 * 9.80665) * cantidad
 			End If
-			L_Flow.DataGridView1.Rows(np).Cells(5).Value = FORMATEA_NUMERO_TOTALDIGITOS(CargaRes, 4)
+			L_Flow.DataGridView1.Rows(fila).Cells(5).Value = FORMATEA_NUMERO_TOTALDIGITOS(CargaRes, 4)
 			sum = sum + CargaRes
 		Next
 
@@ -69,39 +69,39 @@ Public Class Grafico_Diametro
 	''' returns a head in metres without density scaling.
 	''' </summary>
 	Function Calcular_TodosLosAccesorios(ByVal caudal As Double)
-		Dim FactOK As Double
-		Dim k As Double
-		Dim nnn, np As Integer
+		Dim FactorK As Double
+		Dim Kv As Double
+		Dim codigo, fila As Integer
 		Dim sum As Double
 		Dim cantidad As Double
 		Dim CargaRes As Double
-		For np = 0 To L_Flow.DataGridView1.Rows.Count - 1 - 1
-			FactOK = 0
-			k = 0
+		For fila = 0 To L_Flow.DataGridView1.Rows.Count - 1 - 1
+			FactorK = 0
+			Kv = 0
 			CargaRes = 0
-			If CStr(L_Flow.DataGridView1.Rows(np).Cells(0).Value) > "" Then
-				nnn = CType(L_Flow.DataGridView1.Rows(np).Cells(0).Value, Integer)
+			If CStr(L_Flow.DataGridView1.Rows(fila).Cells(0).Value) > "" Then
+				codigo = CType(L_Flow.DataGridView1.Rows(fila).Cells(0).Value, Integer)
 			Else
-				nnn = 0
+				codigo = 0
 			End If
-			cantidad = L_Flow.DataGridView1.Rows(np).Cells(2).Value
-			Dim FACT1 As Double = FUNCION_VELOCIDAD(CDbl(L_Flow.Diametro.Text), caudal)
-            If nnn > 0 Then
-                FactOK = FUNCION_FactorK(nnn, CDbl(L_Flow.Diametro.Text))
+			cantidad = L_Flow.DataGridView1.Rows(fila).Cells(2).Value
+			Dim velocidad As Double = FUNCION_VELOCIDAD(CDbl(L_Flow.Diametro.Text), caudal)
+            If codigo > 0 Then
+                FactorK = FUNCION_FactorK(codigo, CDbl(L_Flow.Diametro.Text))
             Else
-                If CStr(L_Flow.DataGridView1.Rows(np).Cells(3).Value) > "" Then
-                    FactOK = L_Flow.DataGridView1.Rows(np).Cells(3).Value
+                If CStr(L_Flow.DataGridView1.Rows(fila).Cells(3).Value) > "" Then
+                    FactorK = L_Flow.DataGridView1.Rows(fila).Cells(3).Value
                 End If
-                If CStr(L_Flow.DataGridView1.Rows(np).Cells(4).Value) > "" Then
-                    k = L_Flow.DataGridView1.Rows(np).Cells(4).Value
+                If CStr(L_Flow.DataGridView1.Rows(fila).Cells(4).Value) > "" Then
+                    Kv = L_Flow.DataGridView1.Rows(fila).Cells(4).Value
                 End If
             End If
-            If FactOK > 0 Then
-                CargaRes = FactOK * FACT1 ^ 2 / (2 * 9.80665) * cantidad
+            If FactorK > 0 Then
+                CargaRes = FactorK * velocidad ^ 2 / (2 * 9.80665) * cantidad
             End If
-            ' When k is positive, its result replaces the K-based one for that row.
-            If k > 0 Then
-                CargaRes = caudal ^ 2 / (k ^ 2 * 9.80665) * cantidad
+            ' When Kv is positive, its result replaces the K-based one for that row.
+            If Kv > 0 Then
+                CargaRes = caudal ^ 2 / (Kv ^ 2 * 9.80665) * cantidad
             End If
 			sum = sum + CargaRes
 		Next
@@ -134,7 +134,7 @@ Public Class Grafico_Diametro
 		ChartDiametro.ChartAreas(0).AxisX.MinorGrid.Interval = Longitud_eje / 5
 
 		Dim CargaAccesorios As Double
-		Dim TotalAccesorios As Double
+		Dim Reynolds As Double
 		Dim CargaTrectoTurb As Double
 		Dim CargaTrectoLam As Double
 		Dim PerdidaCelevacion As Double
@@ -150,12 +150,11 @@ Public Class Grafico_Diametro
 		For diam = Dinicial To Dfinal Step tamano
 
 			CargaAccesorios = Calcular_Accesorios(diam, Publica_Qpantalla)
-            ' Despite its name, TotalAccesorios holds the Reynolds number for this diameter,
-            ' computed with Vcin. The thresholds below pick which curves get a point: 2000 or more
-            ' adds turbulent, strictly between 2000 and 4000 adds the transition estimate, 4000 or
-            ' less adds laminar, and 4000 or more adds fittings and total. Between 2000 and 4000
-            ' three curves share the same X.
-            TotalAccesorios = FUNCION_REYNOLDS(FUNCION_VELOCIDAD(diam, Publica_Qpantalla), diam, Vcin)
+            ' The Reynolds number for this diameter, computed with Vcin. The thresholds below pick
+            ' which curves get a point: 2000 or more adds turbulent, strictly between 2000 and 4000
+            ' adds the transition estimate, 4000 or less adds laminar, and 4000 or more adds
+            ' fittings and total. Between 2000 and 4000 three curves share the same X.
+            Reynolds = FUNCION_REYNOLDS(FUNCION_VELOCIDAD(diam, Publica_Qpantalla), diam, Vcin)
 
             CargaTrectoTurb = Funidades * FUNCION_PCarga_por_tRecto_turbulento(Publica_Qpantalla, Publica_DensidadPantalla, Publica_VdinamicaPantalla, diam, Publica_RugosidadPantalla, Publica_LongitudPantalla)
             CargaTrectoLam = Funidades * FUNCION_PCarga_por_tRecto_laminar(Publica_Qpantalla, Publica_DensidadPantalla, Publica_VdinamicaPantalla, diam, Publica_RugosidadPantalla, Publica_LongitudPantalla)
@@ -174,26 +173,26 @@ Public Class Grafico_Diametro
 
 
             'Añades los punto a la serie free
-            If TotalAccesorios >= 2000 Then
+            If Reynolds >= 2000 Then
                 ChartDiametro.Series("Turbulento").Points.AddXY(diam, CargaTrectoTurb)
             End If
 
-            If TotalAccesorios > 2000 And TotalAccesorios < 4000 Then
+            If Reynolds > 2000 And Reynolds < 4000 Then
                 'y'  y'  y'  y'  y'  y'  y'  y'  y'  y'  y'  y'  y' VELOCIDAD CRITERIO y'  y'  y'  y'  y'  y'  y'  y'  y'  y'  y'  y'  y'  y'  y'  y'  y'  
                 'Publica_Qpantalla está en m3/h
                 VelocCriterio = Publica_Qpantalla / 3600 / (3.141592 * (diam / 2000) ^ 2)
-                PerdidaCZonaTransic = Funidades * (FUNCION_Pcarga_metro(FUNCION_factorf_general(Publica_RugosidadPantalla, diam, TotalAccesorios), diam, Publica_DensidadPantalla, VelocCriterio) * Publica_LongitudPantalla)
+                PerdidaCZonaTransic = Funidades * (FUNCION_Pcarga_metro(FUNCION_factorf_general(Publica_RugosidadPantalla, diam, Reynolds), diam, Publica_DensidadPantalla, VelocCriterio) * Publica_LongitudPantalla)
                 ChartDiametro.Series("ZonaTransicion").Points.AddXY(diam, PerdidaCZonaTransic)
                 ChartDiametro.Series("ZonaTransicion").IsVisibleInLegend = True
             End If
 
-            If TotalAccesorios <= 4000 Then
+            If Reynolds <= 4000 Then
                 ChartDiametro.Series("Laminar").Points.AddXY(diam, CargaTrectoLam)
                 ChartDiametro.Series("Laminar").IsVisibleInLegend = True
             End If
 
 
-			If TotalAccesorios >= 4000 Then
+			If Reynolds >= 4000 Then
 				' Here the fittings curve is gated by the loss shown on L_Flow, not by
 				' CargaAccesorios as in the other plots. L_Flow leaves it blank when a row fails.
 				If If(L_Flow.PCargaAccesorios.Text = "", 0, CDbl(L_Flow.PCargaAccesorios.Text)) > 0 Then
@@ -281,7 +280,7 @@ Public Class Grafico_Diametro
 		ChartDiametro.ChartAreas(0).AxisX.MinorGrid.Interval = Longitud_eje / 100
 
 		Dim CargaAccesorios As Double
-		Dim TotalAccesorios As Double
+		Dim Reynolds As Double
 		Dim CargaTrectoTurb As Double
 		Dim PerdidaCelevacion As Double
 
@@ -292,7 +291,7 @@ Public Class Grafico_Diametro
 
 		CargaAccesorios = Calcular_Accesorios(Publica_DiametroPantalla, Publica_Qpantalla)
 		For Rugosidad = Dinicial To Dfinal Step tamano
-			TotalAccesorios = FUNCION_REYNOLDS(FUNCION_VELOCIDAD(Publica_DiametroPantalla, Publica_Qpantalla), Publica_DiametroPantalla, Vcin)
+			Reynolds = FUNCION_REYNOLDS(FUNCION_VELOCIDAD(Publica_DiametroPantalla, Publica_Qpantalla), Publica_DiametroPantalla, Vcin)
 			CargaTrectoTurb = Funidades * FUNCION_PCarga_por_tRecto_turbulento(Publica_Qpantalla, Publica_DensidadPantalla, Publica_VdinamicaPantalla, Publica_DiametroPantalla, Rugosidad, Publica_LongitudPantalla)
 
             If CheckBoxElevacion.Checked And CDbl(L_Flow.Elevacion.Text) <> 0 Then
@@ -304,7 +303,7 @@ Public Class Grafico_Diametro
                 ChartDiametro.Series("Elevacion").IsVisibleInLegend = False
             End If
 
-			If TotalAccesorios >= 4000 Then
+			If Reynolds >= 4000 Then
 				ChartDiametro.Series("Turbulento").Points.AddXY(Rugosidad, CargaTrectoTurb)
 				If CargaAccesorios > 0 Then
 					ChartDiametro.Series("Accesorios").IsVisibleInLegend = True
@@ -360,7 +359,7 @@ Public Class Grafico_Diametro
 		ChartDiametro.ChartAreas(0).AxisX.MinorGrid.Interval = Longitud_eje / 5
 
 		Dim CargaAccesorios As Double
-		Dim TotalAccesorios As Double
+		Dim Reynolds As Double
 		Dim CargaTrectoTurb As Double
 		Dim CargaTrectoLam As Double
 		Dim PerdidaCelevacion As Double
@@ -381,7 +380,7 @@ Public Class Grafico_Diametro
 
 			CargaAccesorios = Calcular_Accesorios(dia, Caudalm3h)
 
-            TotalAccesorios = FUNCION_REYNOLDS(FUNCION_VELOCIDAD(dia, Caudalm3h), dia, Vcin)
+            Reynolds = FUNCION_REYNOLDS(FUNCION_VELOCIDAD(dia, Caudalm3h), dia, Vcin)
 
             CargaTrectoTurb = Funidades * FUNCION_PCarga_por_tRecto_turbulento(Caudalm3h, Publica_DensidadPantalla, Publica_VdinamicaPantalla, dia, Publica_RugosidadPantalla, Publica_LongitudPantalla)
 			CargaTrectoLam = Funidades * FUNCION_PCarga_por_tRecto_laminar(Caudalm3h, Publica_DensidadPantalla, Publica_VdinamicaPantalla, dia, Publica_RugosidadPantalla, Publica_LongitudPantalla)
@@ -396,25 +395,25 @@ Public Class Grafico_Diametro
             End If
 
             'Añades los punto a la serie free
-            If TotalAccesorios >= 2000 Then
+            If Reynolds >= 2000 Then
                 ChartDiametro.Series("Turbulento").Points.AddXY(caudal, CargaTrectoTurb)
             End If
 
-            If TotalAccesorios > 2000 And TotalAccesorios < 4000 Then
+            If Reynolds > 2000 And Reynolds < 4000 Then
                 'y'  y'  y'  y'  y'  y'  y'  y'  y'  y'  y'  y'  y' VELOCIDAD CRITERIO y'  y'  y'  y'  y'  y'  y'  y'  y'  y'  y'  y'  y'  y'  y'  y'  y'  
                 'Publica_Qpantalla está en m3/h
                 VelocCriterio = Caudalm3h / 3600 / (3.141592 * (dia / 2000) ^ 2)
-                PerdidaCZonaTransic = Funidades * (FUNCION_Pcarga_metro(FUNCION_factorf_general(Publica_RugosidadPantalla, dia, TotalAccesorios), dia, Publica_DensidadPantalla, VelocCriterio) * Publica_LongitudPantalla)
+                PerdidaCZonaTransic = Funidades * (FUNCION_Pcarga_metro(FUNCION_factorf_general(Publica_RugosidadPantalla, dia, Reynolds), dia, Publica_DensidadPantalla, VelocCriterio) * Publica_LongitudPantalla)
                 ChartDiametro.Series("ZonaTransicion").Points.AddXY(caudal, PerdidaCZonaTransic)
                 ChartDiametro.Series("ZonaTransicion").IsVisibleInLegend = True
             End If
-			If TotalAccesorios <= 4000 Then
+			If Reynolds <= 4000 Then
 				ChartDiametro.Series("Laminar").Points.AddXY(caudal, CargaTrectoLam)
 				ChartDiametro.Series("Laminar").IsVisibleInLegend = True
 			End If
 
 
-			If TotalAccesorios >= 4000 Then
+			If Reynolds >= 4000 Then
 				If CargaAccesorios > 0 Then
 					ChartDiametro.Series("Accesorios").Points.AddXY(caudal, Funidades * CargaAccesorios)
 					ChartDiametro.Series("Accesorios").IsVisibleInLegend = True
@@ -467,7 +466,7 @@ Public Class Grafico_Diametro
 		ChartDiametro.ChartAreas(0).AxisX.MinorGrid.Interval = Longitud_eje / 5
 
 		Dim CargaAccesorios As Double
-		Dim TotalAccesorios As Double
+		Dim Reynolds As Double
 		Dim CargaTrectoTurb As Double
 		Dim CargaTrectoLam As Double
 		Dim PerdidaCelevacion As Double
@@ -486,7 +485,7 @@ Public Class Grafico_Diametro
             VdinamicaPas = UdsConversion_ViscosidadDinamica(Vdinamica, L_Flow.UdsViscosidadDinamica.Text, "Pa·s")
             ' Dynamic viscosity in Pa·s divided by density in kg/m3 gives the kinematic viscosity
             ' in m²/s for the Reynolds number.
-            TotalAccesorios = FUNCION_REYNOLDS(FUNCION_VELOCIDAD(dia, Publica_Qpantalla), dia, VdinamicaPas / Publica_DensidadPantalla)
+            Reynolds = FUNCION_REYNOLDS(FUNCION_VELOCIDAD(dia, Publica_Qpantalla), dia, VdinamicaPas / Publica_DensidadPantalla)
             CargaTrectoTurb = Funidades * FUNCION_PCarga_por_tRecto_turbulento(Publica_Qpantalla, Publica_DensidadPantalla, VdinamicaPas, dia, Publica_RugosidadPantalla, Publica_LongitudPantalla)
             CargaTrectoLam = Funidades * FUNCION_PCarga_por_tRecto_laminar(Publica_Qpantalla, Publica_DensidadPantalla, VdinamicaPas, dia, Publica_RugosidadPantalla, Publica_LongitudPantalla)
 
@@ -500,25 +499,25 @@ Public Class Grafico_Diametro
             End If
 
             'Añades los punto a la serie free
-            If TotalAccesorios >= 2000 Then
+            If Reynolds >= 2000 Then
                 ChartDiametro.Series("Turbulento").Points.AddXY(Vdinamica, CargaTrectoTurb)
             End If
-            If TotalAccesorios > 2000 And TotalAccesorios < 4000 Then
+            If Reynolds > 2000 And Reynolds < 4000 Then
                 'y'  y'  y'  y'  y'  y'  y'  y'  y'  y'  y'  y'  y' VELOCIDAD CRITERIO y'  y'  y'  y'  y'  y'  y'  y'  y'  y'  y'  y'  y'  y'  y'  y'  y'  
                 'Publica_Qpantalla está en m3/h
                 VelocCriterio = Publica_Qpantalla / 3600 / (3.141592 * (dia / 2000) ^ 2)
-                PerdidaCZonaTransic = Funidades * (FUNCION_Pcarga_metro(FUNCION_factorf_general(Publica_RugosidadPantalla, dia, TotalAccesorios), dia, Publica_DensidadPantalla, VelocCriterio) * Publica_LongitudPantalla)
+                PerdidaCZonaTransic = Funidades * (FUNCION_Pcarga_metro(FUNCION_factorf_general(Publica_RugosidadPantalla, dia, Reynolds), dia, Publica_DensidadPantalla, VelocCriterio) * Publica_LongitudPantalla)
                 ChartDiametro.Series("ZonaTransicion").Points.AddXY(Vdinamica, PerdidaCZonaTransic)
                 ChartDiametro.Series("ZonaTransicion").IsVisibleInLegend = True
             End If
 
-            If TotalAccesorios <= 4000 Then
+            If Reynolds <= 4000 Then
                 ChartDiametro.Series("Laminar").Points.AddXY(Vdinamica, CargaTrectoLam)
                 ChartDiametro.Series("Laminar").IsVisibleInLegend = True
             End If
 
 
-            If TotalAccesorios >= 4000 Then
+            If Reynolds >= 4000 Then
                 If CargaAccesorios > 0 Then
                     ChartDiametro.Series("Accesorios").IsVisibleInLegend = True
                     ChartDiametro.Series("Accesorios").Points.AddXY(Vdinamica, Funidades * CargaAccesorios)
