@@ -5,11 +5,8 @@ Public Class Grafico_Bomba
     Public Function CalcularBomba()
 
         '--- DEFINICIÓN DE VARIABLES LOCALES ---
-        Dim IncrementoDcha As Double
-
         Dim Ha As Double
         Dim HaMem As Double
-        Dim HaMemAlturaMax As Double
         Dim Hd As Double
         Dim Alt As Double
         Dim QPtoTrabajo As Double
@@ -26,7 +23,7 @@ Public Class Grafico_Bomba
         Dim IncrCaudalSimulacion As Double
 
         '***************************************************************************
-        Dim XminIzda, XmaxIzda, YminIzda, YmaxIzda, XminDcha, XmaxDcha, YminDcha, YmaxDcha As Double
+        Dim XminDcha, XmaxDcha As Double
         Dim X0, X1, X2, X3, X4, Y0, Y1, Y2, Y3, Y4 As Double
 
         X0 = L_Flow.X0.Text
@@ -167,25 +164,24 @@ Public Class Grafico_Bomba
     '*********************************************
     Public Function Calc_Acces(ByVal diametro As Double, ByVal caudal As Double)
 
-        Dim dTraza, densidadms, caudalMS, Le, PcargaLoc, dia As Double
+        Dim cantidad, densidadms, Le, PcargaLoc, Kv As Double
         Dim kk, kkFilas As Integer
 
         kkFilas = L_Flow.DataGridView1.Rows.Count
 
         '************
         densidadms = ConversionUds.UdsConversion_Densidad(L_Flow.Densidad.Text, L_Flow.ComboBox2.Text, "kg/m3") 'UdsConversion_Densidad()
-        caudalMS = caudal ' Its caller hands it the flow in m3/h.
 
 
         '*****************************************************************'
         '***   PARA CALCULAR LAS PÉRDIDAS LOCALIZADAS TOMAMOS VELOCIDAD MEDIA
         '*****************************************************************'
         For kk = 0 To kkFilas - 1 'HASTA FILAS TABLA3 o DATAGRID3
-            dTraza = L_Flow.DataGridView1.Rows(kk).Cells(2).Value
-            ' The same test guards both the assignment and the use of Le and dia, so each row only
+            cantidad = L_Flow.DataGridView1.Rows(kk).Cells(2).Value
+            ' The same test guards both the assignment and the use of Le and Kv, so each row only
             ' uses values read from that row.
             If L_Flow.DataGridView1.Rows(kk).Cells(3).Value > "0" Then Le = L_Flow.DataGridView1.Rows(kk).Cells(3).Value  '******************************** PASAR A UNIDADES INTERNACIONALES
-            If L_Flow.DataGridView1.Rows(kk).Cells(4).Value > "0" Then dia = L_Flow.DataGridView1.Rows(kk).Cells(4).Value
+            If L_Flow.DataGridView1.Rows(kk).Cells(4).Value > "0" Then Kv = L_Flow.DataGridView1.Rows(kk).Cells(4).Value
 
 
             Dim Velocidad As Double
@@ -196,9 +192,9 @@ Public Class Grafico_Bomba
             '******LA Ps nominal (Le) (tabla 3) está medida en metros de tubería recta según la metodología de PC
             '*************************************************************************************************''
             If L_Flow.DataGridView1.Rows(kk).Cells(3).Value > "0" Then 'daba fallo cuando era nulo
-                ' The K·v²/2g term in metres. With v = 2 m/s and dTraza·Le = 1, it adds 4/19.6133
+                ' The K·v²/2g term in metres. With v = 2 m/s and cantidad·Le = 1, it adds 4/19.6133
                 ' ≈ 0.204 m.
-                PcargaLoc = PcargaLoc + dTraza * Le * (Velocidad ^ 2) / (2 * 9.80665)  '***************** SE DIVIDE POR 2g SIN CONVERTIR A PASCALES (BARES)
+                PcargaLoc = PcargaLoc + cantidad * Le * (Velocidad ^ 2) / (2 * 9.80665)  '***************** SE DIVIDE POR 2g SIN CONVERTIR A PASCALES (BARES)
             End If
 
             '*******************************************************************************************
@@ -208,7 +204,7 @@ Public Class Grafico_Bomba
 
             If L_Flow.DataGridView1.Rows(kk).Cells(4).Value > "0" Then
                 ' A row whose cells 3 and 4 are both positive adds both terms.
-                PcargaLoc = PcargaLoc + (caudalMS ^ 2) / (dia ^ 2) * densidadms * dTraza / 1000 * (100000 / (densidadms * 9.81))  '***************** SE DIVIDE POR 2g SIN CONVERTIR A PASCALES (BARES)
+                PcargaLoc = PcargaLoc + (caudal ^ 2) / (Kv ^ 2) * densidadms * cantidad / 1000 * (100000 / (densidadms * 9.81))  '***************** SE DIVIDE POR 2g SIN CONVERTIR A PASCALES (BARES)
             End If
             '''''''''''''''''''''''''''''''''''''''''''''''''
         Next
