@@ -162,7 +162,7 @@ Partial Public Class L_Flow
         '-----------------------------------------------------------------------------------------------------------------
 
         'CALCULA PERDIDA DE CARGA (metro de agua)
-        If Not (Public_diametro = 0) And Not (Public_diametro = 0) And Not (dens = 0) And Not (Public_V = 0) Then
+        If Not (Public_diametro = 0) And Not (dens = 0) And Not (Public_V = 0) Then
             If Var_diametro <> 0 Then
                 Var_PC_metro = FUNCION_Pcarga_metro(Public_ffriccion, Public_diametro, dens, Public_V)
                 Label9.Text = ConversionUds.UdsConversion_Presion(FuncionesVariasGenerales.FORMATEA_NUMERO_TOTALDIGITOS(Var_PC_metro, 5), "mbar", UdsPresion.Text)
@@ -250,7 +250,7 @@ Partial Public Class L_Flow
         Dim FilasDataGrid As Integer
         FilasDataGrid = DataGridView1.Rows.Count
 
-        Dim Var_VelocidadTubeira As Double
+        Dim Var_VelocidadTuberia As Double
         For i = 0 To FilasDataGrid - 1
             Var_FactorK = 0
             Var_factorTotaltuberia = 0
@@ -268,7 +268,7 @@ Partial Public Class L_Flow
             ' An empty count cell converts to 0, so that row adds no loss.
             Var_numeroAccesorios = DataGridView1.Rows(i).Cells(2).Value
             'Calcular velocidad de la tubería
-            Var_VelocidadTubeira = FUNCION_VELOCIDAD(Diametro.Text, ConversionUds.UdsConversion_Caudal(Q.Text, ComboBox1.Text, "m3/h"))
+            Var_VelocidadTuberia = FUNCION_VELOCIDAD(Diametro.Text, ConversionUds.UdsConversion_Caudal(Q.Text, ComboBox1.Text, "m3/h"))
 
 
             If Var_codigointernoAccesorio > 0 Then
@@ -287,7 +287,7 @@ Partial Public Class L_Flow
             If Var_FactorK > 0 Then
                 ' Head loss = K·v²/(2g) × count, in metres. Example: K 0.5, v 2 m/s, count 3 gives
                 ' 0.5·4/19.6133·3 = 0.306 m.
-                Var_PCARGA_metro_Accesorios = Var_FactorK * Var_VelocidadTubeira ^ 2 / (2 * 9.80665) * Var_numeroAccesorios
+                Var_PCARGA_metro_Accesorios = Var_FactorK * Var_VelocidadTuberia ^ 2 / (2 * 9.80665) * Var_numeroAccesorios
 
             End If
             ' If a row has both a K value and a column 4 value, this result replaces the K-based
@@ -376,13 +376,9 @@ L0:
         ' Keeps only digits, comma, period and backspace, and only while the text stays numeric.
         ' Assigning "" makes KeyChar Chr(0), which drops the key.
         If InStr(1, "0123456789,." & Chr(8), e.KeyChar) = 0 Or (e.KeyChar <> Chr(8) And Not IsNumeric(sender.text & e.KeyChar)) Then e.KeyChar = ""
-        Dim str1 As String
-        Dim SeparadorDecimal As String = ","
-        str1 = "."
-
         ' Either separator key is mapped to the culture's decimal separator, because the implicit
         ' string-to-number conversions in calcular use the current culture.
-        SeparadorDecimal = System.Globalization.CultureInfo.CurrentCulture.NumberFormat.NumberDecimalSeparator
+        Dim SeparadorDecimal As String = System.Globalization.CultureInfo.CurrentCulture.NumberFormat.NumberDecimalSeparator
 
         If SeparadorDecimal = "." And e.KeyChar = "," Then
             e.KeyChar = "."

@@ -24,8 +24,6 @@ Public Class ViscosidadCinematica
         If InStr(1, "0123456789,.-eE" & Chr(8), e.KeyChar) = 0 Or (e.KeyChar <> Chr(8) And Not IsNumeric(sender.text & e.KeyChar & "0")) Then
             e.KeyChar = ""
         End If
-        Dim esPunto As String = ","
-        Dim esComa As String = "."
         Dim Simbolo As String = System.Globalization.CultureInfo.CurrentCulture.NumberFormat.NumberDecimalSeparator
         ' Either separator key is entered as the current culture's decimal separator.
         If Simbolo = "." And e.KeyChar = "," Then
