@@ -23,7 +23,7 @@ Module ConversionUds
 
         ' dato1 is the factor for the source unit and dato2 the factor for the target unit. Each
         ' factor is how many of that unit equal one m3/h.
-        Dim dato1, dato2, dato3 As Double
+        Dim dato1, dato2 As Double
 
         ' An unmatched source unit leaves dato1 at 0, and the Double division then gives Infinity,
         ' or NaN when valor is 0.
@@ -60,9 +60,7 @@ Module ConversionUds
 
         ' Divide to reach the base unit, then multiply to leave it. Example: 10 l/s gives 10 * 1 /
         ' 0.277777777777, about 36 m3/h.
-        dato3 = valor * dato2 / dato1
-
-        UdsConversion_Caudal = dato3
+        UdsConversion_Caudal = valor * dato2 / dato1
 
     End Function
     '----------------------------------------------------------------------------------
@@ -70,7 +68,7 @@ Module ConversionUds
 
         ' Factors are units per one kg/m3. Unmatched names give the same 0, Infinity or NaN
         ' results as the flow conversion.
-        Dim dato1, dato2, dato3 As Double
+        Dim dato1, dato2 As Double
 
         Select Case unidad_de
             Case "kg/m3"
@@ -95,15 +93,13 @@ Module ConversionUds
         End Select
 
         ' Example: 1 g/ml gives 1 * 1 / 0.001 = 1000 kg/m3.
-        dato3 = valor * dato2 / dato1
-
-        UdsConversion_Densidad = dato3
+        UdsConversion_Densidad = valor * dato2 / dato1
 
     End Function
     '----------------------------------------------------------------------------------
     Function UdsConversion_ViscosidadDinamica(valor As Double, unidad_de As String, unidad_resultado As String) As Double
 
-        Dim dato1, dato2, dato3 As Double
+        Dim dato1, dato2 As Double
 
         ' Factors are units per one Pa·s. The key uses a middle dot, so callers must pass that
         ' exact character.
@@ -127,15 +123,13 @@ Module ConversionUds
 
 
         ' Example: 1 cp gives 1 * 1 / 1000 = 0.001 Pa·s.
-        dato3 = valor * dato2 / dato1
-
-        UdsConversion_ViscosidadDinamica = dato3
+        UdsConversion_ViscosidadDinamica = valor * dato2 / dato1
 
     End Function
     '----------------------------------------------------------------------------------
     Function UdsConversion_ViscosidadCinematica(valor As Double, unidad_de As String, unidad_resultado As String) As Double
 
-        Dim dato1, dato2, dato3 As Double
+        Dim dato1, dato2 As Double
 
         ' Factors are units per one m2/s.
         Select Case unidad_de
@@ -162,9 +156,7 @@ Module ConversionUds
 
 
         ' Example: 1 cSt gives 1 / 1000000 = 0.000001 m2/s.
-        dato3 = valor * dato2 / dato1
-
-        UdsConversion_ViscosidadCinematica = dato3
+        UdsConversion_ViscosidadCinematica = valor * dato2 / dato1
 
     End Function
     '----------------------------------------------------------------------------------
@@ -172,7 +164,6 @@ Module ConversionUds
 
         Dim dato1 As Double
         Dim dato2 As Double
-        Dim dato3 As Double
 
         'Para llevarlo a bares: 
 
@@ -215,15 +206,13 @@ Module ConversionUds
 
 
         ' Example: 1 atm gives 1.01324997 bar, and that divided by 0.06894759 is about 14.696 psi.
-        dato3 = dato1
-
-        UdsConversion_Presion = dato3
+        UdsConversion_Presion = dato1
 
     End Function
     '----------------------------------------------------------------------------------
     Function UdsConversion_Volumen(valor As Double, unidad_de As String, unidad_resultado As String) As Double
 
-        Dim dato1, dato2, dato3 As Double
+        Dim dato1, dato2 As Double
 
         'Primero llevamos todo a L (Nuestra unidad de referencia):
 
@@ -245,9 +234,7 @@ Module ConversionUds
         If unidad_resultado = "Imp Gal" Then dato1 = dato2 * 0.21978021978022
 
         ' Example: 2 ft3 gives 2 / 0.035314662471285, about 56.63 L.
-        dato3 = dato1
-
-        UdsConversion_Volumen = dato3
+        UdsConversion_Volumen = dato1
 
     End Function
     '----------------------------------------------------------------------------------

@@ -40,8 +40,7 @@ Public Class Rugosidades
                 Me.Text = "Material Selection"
         End Select
 
-        ' q is declared As Object, so RUG(q) and q += 1 rely on late-bound conversion.
-        Dim q As Object = 0
+        Dim q As Integer = 0
 
         RUG(q) = 0.046       'ACERO
         q += 1
