@@ -214,22 +214,22 @@ Public Class Grafico_Diametro
 
 		'---------------------------------------------------------------------
         'VER SI HAY ACCESORIOS QUE NO SON TIPO 1
-        Dim Nfilas, ljk As Integer
-        Dim k As Integer
+        Dim Nfilas, fila As Integer
+        Dim AccesoriosPropios As Integer
 
         ' RowCount - 1 leaves out the last grid row. Codes are compared as text, so an empty cell
         ' or "0" counts here, while any code starting with "1" or a higher digit does not.
         Nfilas = L_Flow.DataGridView1.RowCount - 1
-		k = 0
+		AccesoriosPropios = 0
 		If Nfilas > 0 Then
-			For ljk = 0 To (Nfilas - 1)
-				If CStr(L_Flow.DataGridView1.Rows(ljk).Cells(0).Value) < "1" Then
-					k = k + 1
+			For fila = 0 To (Nfilas - 1)
+				If CStr(L_Flow.DataGridView1.Rows(fila).Cells(0).Value) < "1" Then
+					AccesoriosPropios = AccesoriosPropios + 1
 				End If
 			Next
 		End If
-        If k > 0 Then
-            MsgBox("AVISO IMPORTANTE ! : Se han seleccionado un total de " & k & " accesorios que no pertenecen a la base de datos (no son Tipo1). En el gráfico que relaciona la pérdida de carga con el diámetro sólo se considerarán los accesorios procedentes de la base de datos, para el resto no es posible calcular la pérdida de carga (ver motivo y más información en la ayuda)")
+        If AccesoriosPropios > 0 Then
+            MsgBox("AVISO IMPORTANTE ! : Se han seleccionado un total de " & AccesoriosPropios & " accesorios que no pertenecen a la base de datos (no son Tipo1). En el gráfico que relaciona la pérdida de carga con el diámetro sólo se considerarán los accesorios procedentes de la base de datos, para el resto no es posible calcular la pérdida de carga (ver motivo y más información en la ayuda)")
         End If
         '---------------------------------------------------------------------
 
